@@ -1,0 +1,162 @@
+Imports System.Data.OleDb
+Public Class ExpenseEdit
+    ''' <summary>
+    ''' These four fields keep the values as first loaded so undobtn can restore them after edits.
+    ''' </summary>
+    Dim calex As Date
+    Dim infoex As String
+    Dim exex As Integer
+    Dim detailex As String
+
+    Private Sub ExpenseEdit_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        '元の数値を表示させる
+        Dim objConnection As New OleDbConnection
+        With objConnection
+            .ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=C:\RakuRaku農業生活\RakuRaku.mdb"
+        End With
+        ' These local commands reuse the control names and hide the form's fields, so the controls
+        ' are reached only through Me.
+        Dim calenderbox As OleDbCommand = objConnection.CreateCommand
+        Dim infobox As OleDbCommand = objConnection.CreateCommand
+        Dim expensebox As OleDbCommand = objConnection.CreateCommand
+        Dim detailbox As OleDbCommand = objConnection.CreateCommand
+
+        calenderbox.CommandText = "SELECT 日付 FROM Expense WHERE 支出ID = ?"
+        ' OLE DB matches ? placeholders by the order parameters are added, not by their names.
+        calenderbox.Parameters.AddWithValue("?", Expense.exid)
+        infobox.CommandText = "SELECT 内訳 FROM Expense WHERE 支出ID = ?"
+        infobox.Parameters.AddWithValue("?", Expense.exid)
+        expensebox.CommandText = "SELECT 支出 FROM Expense WHERE 支出ID = ?"
+        expensebox.Parameters.AddWithValue("?", Expense.exid)
+        detailbox.CommandText = "SELECT 備考 FROM Expense WHERE 支出ID = ?"
+        detailbox.Parameters.AddWithValue("?", Expense.exid)
+
+        objConnection.Open()
+
+        ' Each ExecuteScalar runs its query again, so the second group below repeats the four
+        ' reads rather than reusing these results.
+        Me.calenderbox.Value = calenderbox.ExecuteScalar
+        Me.infobox.Text = infobox.ExecuteScalar
+        Me.expensebox.Text = expensebox.ExecuteScalar
+        Me.detailbox.Text = detailbox.ExecuteScalar
+
+        calex = calenderbox.ExecuteScalar
+        infoex = infobox.ExecuteScalar
+        exex = expensebox.ExecuteScalar
+        detailex = detailbox.ExecuteScalar
+
+        objConnection.Close()
+    End Sub
+
+    Private Sub expensebox_Leave(sender As Object, e As EventArgs) Handles expensebox.Leave
+        ' Full-width digits are narrowed first so typed Japanese numerals pass IsNumeric.
+        Me.expensebox.Text = StrConv(expensebox.Text, VbStrConv.Narrow)
+
+        ' IsNumeric alone can accept separators, decimals and a currency sign, so these are
+        ' rejected here to keep the amount a whole number.
+        Dim numCheck() As Char = {"\", ",", "."}
+
+        Dim pos = expensebox.Text.IndexOfAny(numCheck, 0)
+
+        If IsNumeric(expensebox.Text) = False Or pos > -1 Then
+            MessageBox.Show("数字以外の文字が記入されています。もう一度お確かめ下さい。『\』『,』や小数点が含まれています。")
+
+            ' A rejected amount reverts to Expense.expdata, not to the value loaded here.
+            expensebox.Text = Expense.expdata
+
+        End If
+    End Sub
+
+    Private Sub infobox_Leave(sender As Object, e As EventArgs) Handles infobox.Leave
+        Dim numCheck() As Char = {",", "、"}
+        Dim pos = infobox.Text.IndexOfAny(numCheck, 0)
+
+        If pos > -1 Then
+            MessageBox.Show("『,』カンマや『、』点は使用出来ません。")
+
+            infobox.Text = Expense.infodata
+
+        Else
+
+        End If
+    End Sub
+
+    Private Sub detailbox_Leave(sender As Object, e As EventArgs) Handles detailbox.Leave
+        Dim numCheck() As Char = {","}
+        Dim pos = detailbox.Text.IndexOfAny(numCheck, 0)
+
+        If pos > -1 Then
+            MessageBox.Show("『,』カンマは使用出来ません。")
+
+            detailbox.Text = Expense.detdata
+
+        Else
+
+        End If
+    End Sub
+
+    Private Sub undobtn_Click(sender As Object, e As EventArgs) Handles undobtn.Click
+        Me.calenderbox.Value = calex
+        Me.infobox.Text = infoex
+        Me.expensebox.Text = exex
+        Me.detailbox.Text = detailex
+    End Sub
+
+    Private Sub editbutton_Click(sender As Object, e As EventArgs) Handles editbutton.Click
+        '元の数を検索してEDIT文を使って書き換える
+
+        If Year(calenderbox.Value) < Year(Today) Or Year(calenderbox.Value) > Year(Today) Then
+            MessageBox.Show("登録する年度が" & Year(Today) & "年に設定されておりません。")
+        Else
+
+            ' The note is optional, so detailbox is not checked.
+            If calenderbox.Text = Nothing Or infobox.Text = Nothing Or expensebox.Text = Nothing Then
+                MessageBox.Show("必須項目に記入されておりません。もう一度お確かめ下さい。")
+            Else
+
+                Dim objConnection As New OleDbConnection
+                With objConnection
+                    .ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=C:\RakuRaku農業生活\RakuRaku.mdb"
+                End With
+                Dim dateday As Date
+                dateday = Me.calenderbox.Text
+                Dim calenderbox As OleDbCommand = objConnection.CreateCommand
+                Dim infobox As OleDbCommand = objConnection.CreateCommand
+                Dim expensebox As OleDbCommand = objConnection.CreateCommand
+                Dim detailbox As OleDbCommand = objConnection.CreateCommand
+
+                Dim ymd As Date = Me.calenderbox.Text
+
+                calenderbox.CommandText = "UPDATE Expense SET 日付 = ? WHERE 支出ID = ?"
+                ' The date parameter must be added before the ID to match the placeholder order in
+                ' the SET and WHERE clauses.
+                calenderbox.Parameters.Add("?", OleDbType.Date).Value = Me.calenderbox.Value
+                calenderbox.Parameters.AddWithValue("?", Expense.exid)
+                infobox.CommandText = "UPDATE Expense SET 内訳 = ? WHERE 支出ID = ?"
+                infobox.Parameters.AddWithValue("?", Me.infobox.Text)
+                infobox.Parameters.AddWithValue("?", Expense.exid)
+                expensebox.CommandText = "UPDATE Expense SET 支出 = ? WHERE 支出ID = ?"
+                expensebox.Parameters.AddWithValue("?", Me.expensebox.Text)
+                expensebox.Parameters.AddWithValue("?", Expense.exid)
+                detailbox.CommandText = "UPDATE Expense SET 備考 = ? WHERE 支出ID = ?"
+                detailbox.Parameters.AddWithValue("?", Me.detailbox.Text)
+                detailbox.Parameters.AddWithValue("?", Expense.exid)
+
+                objConnection.Open()
+                ' Each update commits on its own, so a failure partway leaves the earlier columns
+                ' already written.
+                calenderbox.ExecuteNonQuery()
+                infobox.ExecuteNonQuery()
+                expensebox.ExecuteNonQuery()
+                detailbox.ExecuteNonQuery()
+
+                objConnection.Close()
+
+                MessageBox.Show("編集しました")
+
+                Me.Close()
+
+            End If
+        End If
+    End Sub
+End Class
