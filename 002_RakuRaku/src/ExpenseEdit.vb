@@ -44,6 +44,9 @@ Public Class ExpenseEdit
         infoex = infobox.ExecuteScalar
         exex = expensebox.ExecuteScalar
         detailex = detailbox.ExecuteScalar
+        Expense.expdata = exex
+        Expense.infodata = infoex
+        Expense.detdata = detailex
 
         objConnection.Close()
     End Sub
@@ -61,7 +64,7 @@ Public Class ExpenseEdit
         If IsNumeric(expensebox.Text) = False Or pos > -1 Then
             MessageBox.Show("数字以外の文字が記入されています。もう一度お確かめ下さい。『\』『,』や小数点が含まれています。")
 
-            ' A rejected amount reverts to Expense.expdata, not to the value loaded here.
+            ' A rejected amount reverts to the value loaded here, kept in Expense.expdata.
             expensebox.Text = Expense.expdata
 
         End If

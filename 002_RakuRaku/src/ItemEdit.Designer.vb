@@ -249,7 +249,7 @@ Partial Class ItemEdit
         '
         Me.salesperiod3.Font = New System.Drawing.Font("HGPｺﾞｼｯｸE", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.salesperiod3.FormattingEnabled = True
-        Me.salesperiod3.Items.AddRange(New Object() {"1週間", "2週間", "3週間", "4週間", "5週間", "6週間", "7週間", "8週間", "9週間", "10週間", "11週間", "12週間", "4ヶ月間", "5ヶ月間", "半年間"})
+        Me.salesperiod3.Items.AddRange(New Object() {"1週間", "2週間", "3週間", "4週間", "5週間", "6週間", "7週間", "8週間", "9週間", "10週間", "11週間", "12週間", "4ヶ月間", "5ヶ月間", "半年間", "7ヶ月間", "8ヶ月間", "9ヶ月間", "10ヶ月間", "11ヶ月間"})
         Me.salesperiod3.Location = New System.Drawing.Point(311, 114)
         Me.salesperiod3.Name = "salesperiod3"
         Me.salesperiod3.Size = New System.Drawing.Size(78, 23)
