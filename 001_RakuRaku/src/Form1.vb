@@ -26,9 +26,9 @@ Public Class Form1
             Exit Sub
         End If
         If My.Computer.FileSystem.DirectoryExists("C:\RakuRaku農業生活") Then
-            My.Computer.FileSystem.CopyFile(currentdrive & "\RakuRakuSetUpData\DriveCopy\KEN_ALL.CSV", "C:\RakuRaku農業生活\KEN_ALL.CSV")
-            My.Computer.FileSystem.CopyFile(currentdrive & "\RakuRakuSetUpData\DriveCopy\RakuRaku.mdb", "C:\RakuRaku農業生活\RakuRaku.mdb")
-            My.Computer.FileSystem.CopyFile(currentdrive & "\RakuRakuSetUpData\DriveCopy\dotNetFx35setup.exe", "C:\RakuRaku農業生活\dotNetFx35setup.exe")
+            My.Computer.FileSystem.CopyFile(currentdrive & "/RakuRakuSetUpData/DriveCopy/KEN_ALL.CSV", "C:\RakuRaku農業生活\KEN_ALL.CSV")
+            My.Computer.FileSystem.CopyFile(currentdrive & "/RakuRakuSetUpData/DriveCopy/RakuRaku.mdb", "C:\RakuRaku農業生活\RakuRaku.mdb")
+            My.Computer.FileSystem.CopyFile(currentdrive & "/RakuRakuSetUpData/DriveCopy/dotNetFx35setup.exe", "C:\RakuRaku農業生活\dotNetFx35setup.exe")
 
             MessageBox.Show("MicrosoftReportViewer9.0のインストールに移ってください")
             postdata.Enabled = False
@@ -45,13 +45,13 @@ Public Class Form1
 
     Private Sub reportviewer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles reportviewer.Click
         ' Process.Start does not wait for the installer to finish, so step 3 is enabled at once.
-        System.Diagnostics.Process.Start(currentdrive & "\RakuRakuSetUpData\MicroSoftReportViewer\ReportViewer.exe")
+        System.Diagnostics.Process.Start(currentdrive & "/RakuRakuSetUpData/MicroSoftReportViewer/ReportViewer.exe")
         reportviewer.Enabled = False
         rakurakusetup.Enabled = True
     End Sub
 
     Private Sub rakurakusetup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rakurakusetup.Click
-        System.Diagnostics.Process.Start(currentdrive & "\RakuRakuSetUpData\RakuRaku\SetUp.msi")
+        System.Diagnostics.Process.Start(currentdrive & "/RakuRakuSetUpData/RakuRaku/SetUp.msi")
         reportviewer.Enabled = False
         rakurakusetup.Enabled = True
         MessageBox.Show("インストールが完了いたしました。ご利用ありがとうございます。引き続きRakuRaku農業生活をご使用下さい。")
