@@ -142,8 +142,6 @@ Partial Public Class Order
         ' The filter narrows SenderDataGridView to the chosen sender's rows, one row per delivery
         ' address, so Rows(0) carries the sender's name.
         Me.SenderBindingSource.Filter = "送り主ID = '" & Me.senderbox.SelectedValue & "'"
-        Me.sendernameLabel.Text = Me.SenderDataGridView.Rows(0).Cells(1).Value + " 様"
-        Me.messageLabel.Text = "の注文設定です"
 
         Try
             ' Refilling keeps the BindingSource filter, so the grid still shows only the chosen
@@ -171,6 +169,8 @@ Partial Public Class Order
             MessageBox.Show("お届け先がありません。顧客管理のお届け先設定でお届け先を登録して下さい。")
             Exit Sub
         End If
+        Me.sendernameLabel.Text = Me.SenderDataGridView.Rows(0).Cells(1).Value + " 様"
+        Me.messageLabel.Text = "の注文設定です"
 
         If Me.SenderDataGridView.Rows.Count > 0 Then
 
@@ -388,5 +388,178 @@ Partial Public Class Order
         MessageBox.Show("見つかりました。送り主設定の設定ボタンをクリックし、引き続きご注文の追加をして下さい。")
         conn.Close()
 
+    End Sub
+
+    Private Sub clearbtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clearbtn.Click
+        Me.destbox.Text = Nothing
+        Me.itemcategorybox.Text = Nothing
+        Me.itembox.Text = Nothing
+        Me.ordernum.Value = 0
+        Me.pricebox.Text = Nothing
+    End Sub
+
+    Private Sub orderdeletebtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles orderdeletebtn.Click
+        If Me.suborderDataGridView.Rows.Count <= 0 Then
+            MessageBox.Show("削除するデータがありません。もう一度お確かめ下さい。")
+            Exit Sub
+        End If
+
+        ' The lines are not stored yet, so only the list row goes.
+        Me.suborderDataGridView.Rows.Remove(Me.suborderDataGridView.CurrentRow)
+
+        If Me.suborderDataGridView.Rows.Count <= 0 Then
+            Me.sendergroup.Enabled = True
+        End If
+    End Sub
+
+    Private Sub ordersubmitbtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ordersubmitbtn.Click
+
+        Dim conn As New OleDbConnection
+        Dim comm As OleDbCommand
+        Dim count As Integer = 0
+
+        conn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\RakuRaku農業生活\RakuRaku.mdb"
+
+        comm = conn.CreateCommand
+
+        comm.CommandText = "INSERT INTO MainOrder (日付,送り主ID,送り主,送り主フリガナ,送り主連名,送り主郵便番号,送り主住所1,送り主住所2,送り主電話番号,送り主Fax番号,お届け先ID,お届け先,お届け先フリガナ,お届け先連名,お届け先郵便番号,お届け先住所1,お届け先住所2,お届け先電話番号,お届け先Fax番号,商品名,商品カテゴリ,数量,小計,消費税,合計) "
+        comm.CommandText &= "VALUES (?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)"
+
+        conn.Open()
+        For i As Integer = 0 To Me.suborderDataGridView.Rows.Count - 1
+            Dim line As DataGridViewRow = Me.suborderDataGridView.Rows(i)
+            Dim subtotal As Integer = line.Cells(9).Value
+            Dim pretax As Integer = 0
+            Dim posttax As Integer
+            ' The same rule as OrderEdit: with tax on, Int rounds the tax down.
+            If tax = True Then
+                pretax = Int(subtotal * taxrate)
+                posttax = pretax + subtotal
+            Else
+                posttax = subtotal
+            End If
+
+            ' OLE DB binds "?" by position, so the values go in the order of the column list.
+            comm.Parameters.Clear()
+            comm.Parameters.AddWithValue("?", CDate(line.Cells(0).Value))
+            comm.Parameters.AddWithValue("?", Me.sendernum)
+            comm.Parameters.AddWithValue("?", Me.sendernamestring)
+            comm.Parameters.AddWithValue("?", Me.senderfurigana)
+            comm.Parameters.AddWithValue("?", Me.senderrenmei)
+            comm.Parameters.AddWithValue("?", Me.senderpost)
+            comm.Parameters.AddWithValue("?", Me.senderadd1)
+            comm.Parameters.AddWithValue("?", Me.senderadd2)
+            comm.Parameters.AddWithValue("?", Me.senderphone)
+            comm.Parameters.AddWithValue("?", Me.senderfax)
+            ' Cells 9 to 17 of the sender's rows are お届け先ID to お届け先Fax番号.
+            For j As Integer = 0 To Me.SenderDataGridView.Rows.Count - 1
+                If Me.SenderDataGridView.Rows(j).Cells(9).Value = line.Cells(3).Value Then
+                    For k As Integer = 9 To 17
+                        comm.Parameters.AddWithValue("?", Me.SenderDataGridView.Rows(j).Cells(k).Value)
+                    Next
+                    Exit For
+                End If
+            Next
+            comm.Parameters.AddWithValue("?", line.Cells(7).Value)
+            comm.Parameters.AddWithValue("?", line.Cells(5).Value)
+            comm.Parameters.AddWithValue("?", CInt(line.Cells(8).Value))
+            comm.Parameters.AddWithValue("?", subtotal)
+            comm.Parameters.AddWithValue("?", pretax)
+            comm.Parameters.AddWithValue("?", posttax)
+            count += comm.ExecuteNonQuery()
+        Next
+        conn.Close()
+
+        MessageBox.Show(count & "件の注文を登録しました")
+
+        Me.suborderDataGridView.Rows.Clear()
+        Me.sendergroup.Enabled = True
+
+        Try
+            Me.MainOrderTableAdapter.sortbydate(Me.RakuRakuDataSet.MainOrder)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub editbtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles editbtn.Click
+        If Me.MainOrderDataGridView.Rows.Count <= 0 Then
+            MessageBox.Show("編集する注文が指定されておりません。もう一度お確かめ下さい。")
+            Exit Sub
+        End If
+
+        ' Cells(0) is 注文ID; OrderEdit loads the order by the shared orderid.
+        orderid = Me.MainOrderDataGridView.CurrentRow.Cells(0).Value
+
+        Dim ordereditform As New OrderEdit()
+
+        ordereditform.StartPosition = FormStartPosition.CenterScreen
+        ordereditform.ShowDialog()
+
+        Try
+            Me.MainOrderTableAdapter.sortbydate(Me.RakuRakuDataSet.MainOrder)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub deletebtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles deletebtn.Click
+        If Me.MainOrderDataGridView.Rows.Count <= 0 Then
+            MessageBox.Show("削除するデータがありません。もう一度お確かめ下さい。")
+            Exit Sub
+        End If
+
+        ' Cells(1) is 日付 and Cells(3) is 送り主, so the question names the order.
+        Dim answer As DialogResult = MessageBox.Show(Me.MainOrderDataGridView.CurrentRow.Cells(1).Value & "  " & Me.MainOrderDataGridView.CurrentRow.Cells(3).Value & " 様の注文を削除します。よろしいですか？", "確認", MessageBoxButtons.YesNo)
+        If answer = DialogResult.Yes Then
+            Dim conn As New OleDbConnection
+            Dim comm As OleDbCommand
+
+            conn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\RakuRaku農業生活\RakuRaku.mdb"
+
+            comm = conn.CreateCommand
+            comm.CommandText = "DELETE FROM MainOrder WHERE 注文ID = ?"
+            comm.Parameters.AddWithValue("?", Me.MainOrderDataGridView.CurrentRow.Cells(0).Value)
+
+            conn.Open()
+            Dim deleteorder As Integer = comm.ExecuteNonQuery()
+            conn.Close()
+
+            MessageBox.Show(deleteorder & "件のデータを削除しました")
+        End If
+
+        Try
+            Me.MainOrderTableAdapter.sortbydate(Me.RakuRakuDataSet.MainOrder)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub categorysearchbtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles categorysearchbtn.Click
+        If Me.sendersearchbox.Items.Count <= 0 Then
+            MessageBox.Show("顧客データから送り主やお届け先がまだ設定されていません。" & vbNewLine & "顧客管理より送り主やお届け先を設定して下さい。")
+            Exit Sub
+        End If
+
+        ' Whole days: from the start date's midnight up to, not including, the day after the end
+        ' date. The "-" of yyyy-MM-dd stays as written in any culture.
+        Me.MainOrderBindingSource.Filter = "送り主ID = '" & Me.sendersearchbox.SelectedValue & "' AND 日付 >= #" & Me.startdatebox.Value.ToString("yyyy-MM-dd") & "# AND 日付 < #" & Me.lastdatebox.Value.AddDays(1).ToString("yyyy-MM-dd") & "#"
+
+        Try
+            Me.MainOrderTableAdapter.sortbydate(Me.RakuRakuDataSet.MainOrder)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub displayallbtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles displayallbtn.Click
+        ' RemoveFilter drops the search, so the reload below shows every order.
+        Me.MainOrderBindingSource.RemoveFilter()
+
+        Try
+            Me.MainOrderTableAdapter.sortbydate(Me.RakuRakuDataSet.MainOrder)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
 End Class
