@@ -384,16 +384,20 @@ Partial Public Class Order
 
         ' This only selects the sender; the setting button must still be pressed to load the
         ' sender's addresses.
-        Me.senderbox.SelectedValue = comm.ExecuteScalar
+        ' CStr: the box's 送り主ID column holds text, and Mono's ComboBox does not convert the number.
+        Me.senderbox.SelectedValue = CStr(comm.ExecuteScalar)
         MessageBox.Show("見つかりました。送り主設定の設定ボタンをクリックし、引き続きご注文の追加をして下さい。")
         conn.Close()
 
     End Sub
 
     Private Sub clearbtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clearbtn.Click
-        Me.destbox.Text = Nothing
-        Me.itemcategorybox.Text = Nothing
-        Me.itembox.Text = Nothing
+        ' Nothing chosen is index -1. Under Mono the first -1 of a box bound to a table only moves it
+        ' to the first row, so -1 is set twice.
+        For Each box As ComboBox In {Me.destbox, Me.itemcategorybox, Me.itembox}
+            box.SelectedIndex = -1
+            box.SelectedIndex = -1
+        Next
         Me.ordernum.Value = 0
         Me.pricebox.Text = Nothing
     End Sub
@@ -475,11 +479,7 @@ Partial Public Class Order
         Me.suborderDataGridView.Rows.Clear()
         Me.sendergroup.Enabled = True
 
-        Try
-            Me.MainOrderTableAdapter.sortbydate(Me.RakuRakuDataSet.MainOrder)
-        Catch ex As Exception
-            MessageBox.Show(ex.Message)
-        End Try
+        reloadorders()
     End Sub
 
     Private Sub editbtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles editbtn.Click
@@ -496,11 +496,7 @@ Partial Public Class Order
         ordereditform.StartPosition = FormStartPosition.CenterScreen
         ordereditform.ShowDialog()
 
-        Try
-            Me.MainOrderTableAdapter.sortbydate(Me.RakuRakuDataSet.MainOrder)
-        Catch ex As Exception
-            MessageBox.Show(ex.Message)
-        End Try
+        reloadorders()
     End Sub
 
     Private Sub deletebtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles deletebtn.Click
@@ -528,11 +524,7 @@ Partial Public Class Order
             MessageBox.Show(deleteorder & "件のデータを削除しました")
         End If
 
-        Try
-            Me.MainOrderTableAdapter.sortbydate(Me.RakuRakuDataSet.MainOrder)
-        Catch ex As Exception
-            MessageBox.Show(ex.Message)
-        End Try
+        reloadorders()
     End Sub
 
     Private Sub categorysearchbtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles categorysearchbtn.Click
@@ -545,17 +537,18 @@ Partial Public Class Order
         ' date. The "-" of yyyy-MM-dd stays as written in any culture.
         Me.MainOrderBindingSource.Filter = "送り主ID = '" & Me.sendersearchbox.SelectedValue & "' AND 日付 >= #" & Me.startdatebox.Value.ToString("yyyy-MM-dd") & "# AND 日付 < #" & Me.lastdatebox.Value.AddDays(1).ToString("yyyy-MM-dd") & "#"
 
-        Try
-            Me.MainOrderTableAdapter.sortbydate(Me.RakuRakuDataSet.MainOrder)
-        Catch ex As Exception
-            MessageBox.Show(ex.Message)
-        End Try
+        reloadorders()
     End Sub
 
     Private Sub displayallbtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles displayallbtn.Click
         ' RemoveFilter drops the search, so the reload below shows every order.
         Me.MainOrderBindingSource.RemoveFilter()
 
+        reloadorders()
+    End Sub
+
+    ''' <summary>Reloads the order list; a filter on MainOrderBindingSource stays.</summary>
+    Private Sub reloadorders()
         Try
             Me.MainOrderTableAdapter.sortbydate(Me.RakuRakuDataSet.MainOrder)
         Catch ex As Exception
