@@ -70,7 +70,7 @@ Public Class PrintProgress
             readinginfo.Minimum = 0
         ElseIf yearint <> Year(Today) And PrintMenu.printnum = 2 Then
             If expenseexistence = False Then
-                MessageBox.Show("その年にご注文された品はありませんでした。")
+                MessageBox.Show("その年に購入した物はありませんでした。")
                 Close()
                 Exit Sub
             Else
