@@ -1,0 +1,28 @@
+Public Class Billing
+    Public Shared yearnum As Integer '請求書に渡す年度番号
+
+    Private Sub Billing_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        '年度をデータベースから持ってきます
+        Me.YearDataTableAdapter.Fill(Me.RakuRakuDataSet.YearData)
+        For Each row As DataRow In Me.RakuRakuDataSet.YearData.Select("", "年度 DESC")
+            yearbox.Items.Add(row("年度"))
+        Next
+    End Sub
+
+    Private Sub submit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles submit.Click
+        If (yearbox.Text = Nothing) Then
+            MessageBox.Show("年度が指定されておりません。もう一度お確かめ下さい。")
+        Else
+            yearnum = Me.yearbox.Text
+            PrintProgress.yearint = Me.yearbox.Text
+            Dim Dform As New PrintProgress()
+            Dform.StartPosition = FormStartPosition.CenterScreen
+            Dform.ShowDialog()
+            '送料を記入し、請求書を印刷します
+            Dim secondform As New Shipping()
+            secondform.StartPosition = FormStartPosition.CenterScreen
+            secondform.ShowDialog()
+            Me.Close()
+        End If
+    End Sub
+End Class
