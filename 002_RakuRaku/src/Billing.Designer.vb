@@ -26,9 +26,6 @@ Partial Class Billing
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.yearbox = New System.Windows.Forms.ComboBox()
-        Me.RakuRakuDataSet = New RakuRaku農業生活.RakuRakuDataSet()
-        Me.YearDataTableAdapter = New RakuRaku農業生活.RakuRakuDataSetTableAdapters.YearDataTableAdapter()
-        CType(Me.RakuRakuDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'submit
@@ -71,15 +68,6 @@ Partial Class Billing
         Me.yearbox.Size = New System.Drawing.Size(136, 21)
         Me.yearbox.TabIndex = 14
         '
-        'RakuRakuDataSet
-        '
-        Me.RakuRakuDataSet.DataSetName = "RakuRakuDataSet"
-        Me.RakuRakuDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
-        '
-        'YearDataTableAdapter
-        '
-        Me.YearDataTableAdapter.ClearBeforeFill = True
-        '
         'Billing
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
@@ -92,7 +80,6 @@ Partial Class Billing
         Me.Controls.Add(Me.yearbox)
         Me.Name = "Billing"
         Me.Text = "年度選択画面"
-        CType(Me.RakuRakuDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
@@ -101,6 +88,4 @@ Partial Class Billing
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents yearbox As System.Windows.Forms.ComboBox
-    Friend WithEvents RakuRakuDataSet As RakuRaku農業生活.RakuRakuDataSet
-    Friend WithEvents YearDataTableAdapter As RakuRaku農業生活.RakuRakuDataSetTableAdapters.YearDataTableAdapter
 End Class

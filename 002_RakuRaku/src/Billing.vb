@@ -2,11 +2,22 @@ Public Class Billing
     Public Shared yearnum As Integer '請求書に渡す年度番号
 
     Private Sub Billing_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        '年度をデータベースから持ってきます
-        Me.YearDataTableAdapter.Fill(Me.RakuRakuDataSet.YearData)
-        For Each row As DataRow In Me.RakuRakuDataSet.YearData.Select("", "年度 DESC")
-            yearbox.Items.Add(row("年度"))
-        Next
+        yearlist(yearbox)
+    End Sub
+
+    ''' <summary>年度をデータベースから持ってきます。Slip uses it too.</summary>
+    Friend Shared Sub yearlist(ByVal yearbox As ComboBox)
+        Dim cn As New System.Data.OleDb.OleDbConnection
+        cn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\RakuRaku農業生活\RakuRaku.mdb"
+        Dim cmd2 As New System.Data.OleDb.OleDbCommand
+        cmd2.Connection = cn
+        cmd2.CommandText = "SELECT 年度 FROM YearData ORDER BY 年度 DESC"
+        cn.Open()
+        Dim dr2 As System.Data.OleDb.OleDbDataReader = cmd2.ExecuteReader()
+        While (dr2.Read())
+            yearbox.Items.Add(dr2(0))
+        End While
+        cn.Close()
     End Sub
 
     Private Sub submit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles submit.Click

@@ -2,11 +2,7 @@ Public Class Slip
     Public Shared yearnum As Integer '伝票に渡す年度番号
 
     Private Sub Slip_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        '年度をデータベースから持ってきます
-        Me.YearDataTableAdapter.Fill(Me.RakuRakuDataSet.YearData)
-        For Each row As DataRow In Me.RakuRakuDataSet.YearData.Select("", "年度 DESC")
-            yearbox.Items.Add(row("年度"))
-        Next
+        Billing.yearlist(yearbox)
     End Sub
 
     Private Sub submit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles submit.Click
