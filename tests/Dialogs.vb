@@ -58,6 +58,11 @@ Public Class Dialogs
         Return f
     End Function
 
+    ''' <summary>Raises a control's Leave event, where the screens check what was typed.</summary>
+    Public Shared Sub Leave(ByVal c As Control)
+        GetType(Control).GetMethod("OnLeave", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         timer.Stop()
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()

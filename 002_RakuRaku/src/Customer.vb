@@ -94,7 +94,8 @@ Public Class Customer
             Return
         End If
 
-        Dim MySqlCon As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\RakuRaku農業生活\RakuRaku.mdb")
+        Dim MySqlCon As New OleDbConnection
+        MySqlCon.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\RakuRaku農業生活\RakuRaku.mdb"
         Dim cmd As OleDbCommand = MySqlCon.CreateCommand()
         cmd.CommandText = "SELECT COUNT(*) FROM Customer"
         MySqlCon.Open()
@@ -148,7 +149,8 @@ Public Class Customer
         Dim deletename As String = CStr(Me.CustomerDataGridView.CurrentRow.Cells(1).Value)
         If MessageBox.Show(deletename & " を削除します。", "確認", MessageBoxButtons.YesNo) <> Windows.Forms.DialogResult.Yes Then Return
 
-        Dim MySqlCon As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\RakuRaku農業生活\RakuRaku.mdb")
+        Dim MySqlCon As New OleDbConnection
+        MySqlCon.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\RakuRaku農業生活\RakuRaku.mdb"
         Dim cmd As OleDbCommand = MySqlCon.CreateCommand()
         MySqlCon.Open()
         cmd.CommandText = "DELETE FROM Customer WHERE ID = ?"
