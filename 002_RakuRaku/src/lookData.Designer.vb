@@ -587,8 +587,8 @@ Partial Class LookData
         '
         'DataGridViewTextBoxColumn54
         '
-        Me.DataGridViewTextBoxColumn54.DataPropertyName = "小計"
-        Me.DataGridViewTextBoxColumn54.HeaderText = "小計"
+        Me.DataGridViewTextBoxColumn54.DataPropertyName = "合計"
+        Me.DataGridViewTextBoxColumn54.HeaderText = "合計"
         Me.DataGridViewTextBoxColumn54.Name = "DataGridViewTextBoxColumn54"
         Me.DataGridViewTextBoxColumn54.ReadOnly = True
         '

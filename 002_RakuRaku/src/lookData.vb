@@ -94,7 +94,7 @@ Public Class LookData
                 Dim cm_expense As System.Data.OleDb.OleDbCommand = New System.Data.OleDb.OleDbCommand
 
                 ' Cells 0 to 5 follow the column order of the hidden MainOrderDataGridView (日付,
-                ' 送り主, お届け先, 商品名, 数量, 小計), so reordering that grid changes what lands in each
+                ' 送り主, お届け先, 商品名, 数量, 合計), so reordering that grid changes what lands in each
                 ' OrderDataGrid column.
                 For n As Integer = 0 To Me.MainOrderDataGridView.Rows.Count - 1
                     OrderDataGrid.Rows.Add(MainOrderDataGridView.Rows(n).Cells(0).Value, MainOrderDataGridView.Rows(n).Cells(1).Value, _
@@ -119,7 +119,7 @@ Public Class LookData
                         Dim orders() As String = line.Split(",")
                         ' Each line must have at least 24 comma-separated fields, or the index
                         ' throws and stops the load partway.
-                        OrderDataGrid.Rows.Add(orders(1), orders(3), orders(12), orders(20), orders(22), orders(23)) '日付, 送り主, お届け先, 商品名, 数量, 合計
+                        OrderDataGrid.Rows.Add(orders(1), orders(3), orders(12), orders(20), orders(22), orders(25)) '日付, 送り主, お届け先, 商品名, 数量, 合計
                     End While
                     orderscsv.Close()
 
