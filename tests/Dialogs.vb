@@ -58,7 +58,7 @@ Public Class Dialogs
         Return f
     End Function
 
-    ''' <summary>Fires a control's Leave event, as moving the focus away from it does.</summary>
+    ''' <summary>Raises a control's Leave event, where the screens check what was typed.</summary>
     Public Shared Sub Leave(ByVal c As Control)
         GetType(Control).GetMethod("OnLeave", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
     End Sub
