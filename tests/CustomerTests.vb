@@ -3,17 +3,7 @@ Imports RakuRaku農業生活
 
 ''' <summary>The customer screen as Main's 顧客管理 opens it, with CustomerEdit and Sender behind it.</summary>
 Public Class CustomerTests
-    Implements IDisposable
-
-    Private ReadOnly d As New Dialogs()
-
-    Public Sub New()
-        Db.Create()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        d.Dispose()
-    End Sub
+    Inherits DatabaseTest
 
     ''' <summary>Fills the entry boxes as a user types them and leaves each box, then clicks 登録.</summary>
     Private Shared Sub Register(ByVal f As Customer, ByVal name As String, ByVal furigana As String, Optional ByVal phone3 As String = "3333")

@@ -4,18 +4,9 @@ Imports RakuRaku農業生活.RakuRakuDataSetTableAdapters
 
 ''' <summary>The table adapters' queries and the manager's UpdateAll, called as the forms call them.</summary>
 Public Class DataSetTests
-    Implements IDisposable
+    Inherits DatabaseTest
 
-    Private ReadOnly d As New Dialogs()
     Private ReadOnly ds As New RakuRakuDataSet()
-
-    Public Sub New()
-        Db.Create()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        d.Dispose()
-    End Sub
 
     <Fact>
     Public Sub AKanaRowQueryReturnsThatRowInReadingOrderAndSortByEtcTheRest()

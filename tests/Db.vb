@@ -35,3 +35,18 @@ Public Class Db
         End Using
     End Function
 End Class
+
+''' <summary>A test of the program's screens: its own working folder, its dialogs answered, a fresh database.</summary>
+Public MustInherit Class DatabaseTest
+    Implements IDisposable
+
+    Protected ReadOnly d As New Dialogs()
+
+    Protected Sub New()
+        Db.Create()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        d.Dispose()
+    End Sub
+End Class

@@ -3,17 +3,7 @@ Imports RakuRaku農業生活
 
 ''' <summary>支出管理 (Expense, ExpenseEdit), opened as Main's 支出管理 button opens it.</summary>
 Public Class ExpenseTests
-    Implements IDisposable
-
-    Private ReadOnly d As New Dialogs()
-
-    Public Sub New()
-        Db.Create()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        d.Dispose()
-    End Sub
+    Inherits DatabaseTest
 
     Private Function OpenWithOne() As Expense
         Db.Exec("INSERT INTO Expense (日付, 内訳, 支出, 備考, 支出ID) VALUES (?, '肥料', 3000, '', 1)", Today)

@@ -3,18 +3,11 @@ Imports RakuRaku農業生活
 
 ''' <summary>商品カテゴリ (ItemCategory, ItemCategoryEdit), opened from Item's カテゴリの追加 button.</summary>
 Public Class ItemCategoryTests
-    Implements IDisposable
-
-    Private ReadOnly d As New Dialogs()
+    Inherits DatabaseTest
 
     Public Sub New()
-        Db.Create()
         Db.Exec("INSERT INTO ItemCategory (カテゴリ名) VALUES ('野菜')")
         Db.Exec("INSERT INTO Item (商品名, カテゴリ, 価格, 販売時期) VALUES ('トマト', '野菜', 200, '一年中')")
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        d.Dispose()
     End Sub
 
     <Fact>

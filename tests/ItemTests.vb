@@ -3,17 +3,10 @@ Imports RakuRaku農業生活
 
 ''' <summary>商品管理 (Item, ItemEdit), opened as Main's 商品管理 button opens it, on a database with two categories.</summary>
 Public Class ItemTests
-    Implements IDisposable
-
-    Private ReadOnly d As New Dialogs()
+    Inherits DatabaseTest
 
     Public Sub New()
-        Db.Create()
         Db.Exec("INSERT INTO ItemCategory (カテゴリ名) VALUES ('野菜'), ('果物')")
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        d.Dispose()
     End Sub
 
     <Fact>

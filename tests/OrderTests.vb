@@ -3,13 +3,10 @@ Imports RakuRaku農業生活
 
 ''' <summary>The order screen as Main's 注文管理 opens it, on a fresh database.</summary>
 Public Class OrderTests
-    Implements IDisposable
-
-    Private ReadOnly d As New Dialogs()
+    Inherits DatabaseTest
 
     ' Customer 1 sends to customer 2; customer 3 is a sender without recipients. A 野菜 item at 333 yen.
     Public Sub New()
-        Db.Create()
         For Each c In {({1, "山田太郎", "03-1111-1111"}), ({2, "佐藤花子", "03-2222-2222"}), ({3, "鈴木一郎", "03-3333-3333"})}
             Db.Exec("INSERT INTO Customer (ID,名前,フリガナ,連名,郵便番号,住所1,住所2,電話番号,Fax番号) VALUES (?,?,'','','100-0001','東京都','1-1',?,'')", c)
             If c(0) <> 2 Then Db.Exec("INSERT INTO SenderOnly VALUES (?,?,'',?)", c)
@@ -17,10 +14,6 @@ Public Class OrderTests
         Db.Exec("INSERT INTO Sender VALUES (1,'山田太郎','','','100-0001','東京都','1-1','03-1111-1111','',2,'佐藤花子','','','100-0001','東京都','1-1','03-2222-2222','')")
         Db.Exec("INSERT INTO ItemCategory VALUES ('果物'), ('野菜')")
         Db.Exec("INSERT INTO Item (商品名,カテゴリ,価格,販売時期) VALUES ('トマト','野菜',333,'一年中')")
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        d.Dispose()
     End Sub
 
     Private Shared Sub AddOrder(ByVal day As Date, ByVal senderId As Integer)

@@ -7,22 +7,16 @@ Imports RakuRaku農業生活
 ''' rows of the tables it is given. The slip screen is created directly, behind the trial edition's check.
 ''' </summary>
 Public Class PrintTests
-    Implements IDisposable
+    Inherits DatabaseTest
 
-    Private ReadOnly d As New Dialogs()
     Private ReadOnly menu As PrintMenu
     Private ReadOnly thisYear As Integer = Year(Today)
     Private report As ReportViewer
 
     Public Sub New()
-        Db.Create()
         Db.Exec("INSERT INTO YearData (年度) VALUES (?), (?)", CStr(thisYear), CStr(thisYear - 1))
         Db.Exec("INSERT INTO Owner (オーナー名, Eメール) VALUES ('山田農園', 'farm@example.jp')")
         menu = Dialogs.Open(New PrintMenu With {.StartPosition = FormStartPosition.CenterScreen})
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        d.Dispose()
     End Sub
 
     ''' <summary>Presses a button, works the dialogs it opens with the answers given, and keeps the report that

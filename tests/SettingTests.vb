@@ -4,17 +4,7 @@ Imports RakuRaku農業生活
 
 ''' <summary>設定 (Setting), opened as Main's 設定 button opens it.</summary>
 Public Class SettingTests
-    Implements IDisposable
-
-    Private ReadOnly d As New Dialogs()
-
-    Public Sub New()
-        Db.Create()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        d.Dispose()
-    End Sub
+    Inherits DatabaseTest
 
     <Fact>
     Public Sub TaxSettingsAreReadBackByTheOrderScreen()

@@ -3,18 +3,9 @@ Imports RakuRaku農業生活
 
 ''' <summary>The program's start (Main), the year roll-over, data viewing and the graph.</summary>
 Public Class StartTests
-    Implements IDisposable
+    Inherits DatabaseTest
 
-    Private ReadOnly d As New Dialogs()
     Private ReadOnly thisYear As Integer = Today.Year
-
-    Public Sub New()
-        Db.Create()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        d.Dispose()
-    End Sub
 
     ''' <summary>Lets a dialog that works by itself (Progress) run.</summary>
     Private Shared ReadOnly RunsItself As New Action(Of Form)(Sub(f) Return)
