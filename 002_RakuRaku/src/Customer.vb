@@ -156,8 +156,9 @@ Public Class Customer
         cmd.CommandText = "DELETE FROM Customer WHERE ID = ?"
         cmd.Parameters.AddWithValue("?", idnum)
         cmd.ExecuteNonQuery()
-        '一つ目の?には上で加えたIDが入る
         cmd.CommandText = "DELETE FROM Sender WHERE 送り主ID = ? OR お届け先ID = ?"
+        cmd.Parameters.Clear()
+        cmd.Parameters.AddWithValue("?", idnum)
         cmd.Parameters.AddWithValue("?", idnum)
         cmd.ExecuteNonQuery()
         MySqlCon.Close()
