@@ -100,11 +100,15 @@ Public Class CustomerTests
     <Fact>
     Public Sub DeleteRemovesTheCustomerAndTheirSenderRows()
         TwoCustomersOneRecipient()
+        Db.Exec("INSERT INTO Sender VALUES (2,'佐藤花子','ｻﾄｳﾊﾅｺ','','100-0001','東京都','','03-2-2','',1,'山田太郎','ﾔﾏﾀﾞﾀﾛｳ','','100-0001','東京都','','03-1-1','')")
+        Db.Exec("INSERT INTO SenderOnly VALUES (2,'佐藤花子','ｻﾄｳﾊﾅｺ','03-2-2')")
         Dim f = Dialogs.Open(New Customer())
         f.CustomerDataGridView.CurrentCell = f.CustomerDataGridView.Rows(0).Cells(1)
         d.Answer(DialogResult.Yes)
         f.deletebtn.PerformClick()
         Assert.Equal({"山田太郎"}, Names(f.CustomerDataGridView))
         Assert.Equal(0L, Db.Scalar("SELECT COUNT(*) FROM Sender"))
+        ' 佐藤花子's own row, and 山田太郎's, whose only recipient she was.
+        Assert.Equal(0L, Db.Scalar("SELECT COUNT(*) FROM SenderOnly"))
     End Sub
 End Class

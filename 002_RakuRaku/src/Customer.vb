@@ -161,6 +161,10 @@ Public Class Customer
         cmd.Parameters.AddWithValue("?", idnum)
         cmd.Parameters.AddWithValue("?", idnum)
         cmd.ExecuteNonQuery()
+        ' As Sender's load does, SenderOnly keeps only the senders that Sender rows still back.
+        cmd.CommandText = "DELETE FROM SenderOnly WHERE 送り主ID NOT IN (SELECT 送り主ID FROM Sender)"
+        cmd.Parameters.Clear()
+        cmd.ExecuteNonQuery()
         MySqlCon.Close()
         MessageBox.Show(deletename & "のデータを削除しました")
         Me.CustomerTableAdapter.sortbyfurigana(Me.RakuRakuDataSet.Customer)
