@@ -116,13 +116,18 @@ Public Class PrintTests
     <Fact>
     Public Sub ABillShowsTheYearsOrdersAndTheShippingFeeEntered()
         AddOrder()
-        Press(menu.BillingListbtn, Choose(thisYear), New Action(Of Form)(Sub(f)
-                                                                            CType(f, Shipping).shippingfeebox.Text = "500"
-                                                                            CType(f, Shipping).submitbtn.PerformClick()
-                                                                        End Sub))
+        Dim shipping = New Action(Of Form)(Sub(f)
+                                               CType(f, Shipping).shippingfeebox.Text = "500"
+                                               CType(f, Shipping).submitbtn.PerformClick()
+                                           End Sub)
+        Press(menu.BillingListbtn, Choose(thisYear), shipping)
         Assert.Equal({"りんご"}, Shown("RakuRakuDataSet_TempOrder", "商品名"))
         Assert.Equal({"500"}, Shown("RakuRakuDataSet_Shipping", "送料"))
         Assert.Equal(0L, Db.Scalar("SELECT COUNT(*) FROM Shipping"))
+        ' A year without its file lists no orders, not the rows of the print before. Under Mono the progress
+        ' screen still shows after its Load closes it, so it takes an answer of its own.
+        Press(menu.BillingListbtn, Choose(thisYear - 1), New Action(Of Form)(Sub(progress) progress.Close()), shipping)
+        Assert.Empty(Shown("RakuRakuDataSet_TempOrder", "商品名"))
     End Sub
 
     <Fact>

@@ -790,15 +790,7 @@ Public Class LookGraph
                     Else
                         ' The temp tables are emptied first, as Load does, so that the new year's
                         ' rows replace those of a year loaded before instead of adding to them.
-                        Dim tempCn As New OleDbConnection
-                        tempCn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\RakuRaku農業生活\RakuRaku.mdb"
-                        Dim tempCm As OleDbCommand = tempCn.CreateCommand()
-                        tempCn.Open()
-                        tempCm.CommandText = "DELETE * FROM TempOrder"
-                        tempCm.ExecuteNonQuery()
-                        tempCm.CommandText = "DELETE * FROM TempExpense"
-                        tempCm.ExecuteNonQuery()
-                        tempCn.Close()
+                        PrintProgress.emptytemp()
                         Dim progressForm As Progress = New Progress
                         progressForm.StartPosition = FormStartPosition.CenterScreen
                         ' ShowDialog blocks this handler until the dialog closes, so the reads

@@ -106,6 +106,19 @@ Public Class PrintProgress
         Me.TempOrderTableAdapter.Fill(Me.RakuRakuDataSet.TempOrder)
         Me.TempExpenseTableAdapter.Fill(Me.RakuRakuDataSet.TempExpense)
     End Sub
+    ''' <summary>Empties TempOrder and TempExpense in the database, as Load does, for the screens that
+    ''' print or chart another year: Billing and Slip (where YearChoice_Load does it) and LookGraph.</summary>
+    Friend Shared Sub emptytemp()
+        Dim connection As New OleDbConnection()
+        connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\RakuRaku農業生活\RakuRaku.mdb"
+        Dim command As OleDbCommand = connection.CreateCommand()
+        connection.Open()
+        command.CommandText = "DELETE * FROM TempOrder"
+        command.ExecuteNonQuery()
+        command.CommandText = "DELETE * FROM TempExpense"
+        command.ExecuteNonQuery()
+        connection.Close()
+    End Sub
     Private Sub PrintProgress_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         ' Step is 1 and each copied row adds 1 from here.
         readinginfo.Value = 0
