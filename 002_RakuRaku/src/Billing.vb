@@ -3,10 +3,11 @@ Public Class Billing
 
     Private Sub Billing_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         yearlist(yearbox)
+        ' As YearChoice_Load does: PrintProgress leaves the temp tables as they are for a year without orders.
+        PrintProgress.emptytemp()
     End Sub
 
-    ''' <summary>年度をデータベースから持ってきます。Slip uses it too. As YearChoice_Load does, it empties the
-    ''' temp tables, which PrintProgress leaves as they are for a year without orders.</summary>
+    ''' <summary>年度をデータベースから持ってきます。Slip uses it too.</summary>
     Friend Shared Sub yearlist(ByVal yearbox As ComboBox)
         Dim cn As New System.Data.OleDb.OleDbConnection
         cn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\RakuRaku農業生活\RakuRaku.mdb"
@@ -19,8 +20,6 @@ Public Class Billing
             yearbox.Items.Add(dr2(0))
         End While
         cn.Close()
-        'データベースの一時表を空にする
-        PrintProgress.emptytemp()
     End Sub
 
     Private Sub submit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles submit.Click

@@ -143,7 +143,7 @@ Public Class Customer
         Me.CustomerTableAdapter.sortbyfurigana(Me.RakuRakuDataSet.Customer)
     End Sub
 
-    ''' <summary>顧客の削除。送り主やお届け先としてのSenderの行も消す</summary>
+    ''' <summary>顧客の削除。送り主やお届け先としてのSenderの行と、それで送り主でなくなったSenderOnlyの行も消す</summary>
     Private Sub deletebtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles deletebtn.Click
         If Not SelectCustomer() Then Return
         Dim deletename As String = CStr(Me.CustomerDataGridView.CurrentRow.Cells(1).Value)

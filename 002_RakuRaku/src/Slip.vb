@@ -3,6 +3,7 @@ Public Class Slip
 
     Private Sub Slip_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Billing.yearlist(yearbox)
+        PrintProgress.emptytemp()
     End Sub
 
     Private Sub submit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles submit.Click
