@@ -147,8 +147,8 @@ Public Class CustomerEdit
             Dim shokki As String
             Dim h As String
             Dim yuubin As String
-            ' KEN_ALL.CSV is read as Shift-JIS. The reader is opened before validation, but it is
-            ' closed only on the path that does the lookup.
+            ' KEN_ALL.CSV is read as Shift-JIS. The reader is opened before validation and is
+            ' closed on each branch below.
             Dim r As New System.IO.StreamReader("C:\RakuRaku農業生活\KEN_ALL.CSV", System.Text.Encoding.GetEncoding("Shift-JIS"))
             Dim s As String
 
@@ -164,9 +164,11 @@ Public Class CustomerEdit
             If Not IsNumeric(postbox2.Text) Then
                 MessageBox.Show("数字以外を記入しています。数字を記入してください。")
                 postbox2.Text = dpost2
+                r.Close()
             ElseIf kensuu < 4 Or kensuu > 4 Then
                 MessageBox.Show("4桁で記入をお願いします")
                 postbox2.Text = dpost2
+                r.Close()
             Else
                 ' The lookup key is both parts with the hyphen removed, e.g. "123" and "4567" give
                 ' "123-4567", and Remove(3, 1) turns that into "1234567". Column 2 of each CSV
@@ -573,6 +575,7 @@ Public Class CustomerEdit
                     End If
                     ' The statements are not wrapped in a transaction. If one throws, the updates
                     ' run before it stay in the database.
+                    Try
                     db_con.Open()
                     db_command.ExecuteNonQuery()
                     db_com.ExecuteNonQuery()
@@ -641,7 +644,9 @@ Public Class CustomerEdit
                     db_command.ExecuteNonQuery()
                     db_com.ExecuteNonQuery()
                     db_comm.ExecuteNonQuery()
-                    db_con.Close()
+                    Finally
+                        db_con.Close()
+                    End Try
 
 
                     MessageBox.Show("編集しました")
