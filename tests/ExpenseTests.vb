@@ -17,10 +17,13 @@ Public Class ExpenseTests
         f.submitbutton.PerformClick()
         f.calenderbox.Value = Today
         f.infobox.Text = "肥料"
+        f.expensebox.Text = "99999999999"
+        Dialogs.Leave(f.expensebox)
         f.submitbutton.PerformClick()
         f.expensebox.Text = "3000"
         f.submitbutton.PerformClick()
         Assert.Equal({"登録する年度が" & Year(Today) & "年内に設定されておりません。",
+                      Int32.MaxValue & "までの数値（金額)までしか記入することは出来ません。",
                       "必須項目に記入されておりません。もう一度お確かめ下さい。",
                       "1件の支出を追加しました"}, d.Messages)
         Assert.Equal(3000D, Db.Scalar("SELECT 支出 FROM Expense WHERE 支出ID = 1"))

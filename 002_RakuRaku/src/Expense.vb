@@ -182,6 +182,9 @@ Public Class Expense
         If Not IsNumeric(expensebox.Text) Or found > -1 Then
             MessageBox.Show("数字以外の文字が記入されています。もう一度お確かめ下さい。『\』『,』や小数点が含まれています。")
             expensebox.Text = Nothing
+        ElseIf CDbl(expensebox.Text) > Int32.MaxValue OrElse CDbl(expensebox.Text) < Int32.MinValue Then
+            MessageBox.Show(Int32.MaxValue & "までの数値（金額)までしか記入することは出来ません。")
+            expensebox.Text = Nothing
         End If
 
     End Sub
