@@ -43,6 +43,7 @@ Public Class ExpenseTests
     <Fact>
     Public Sub EditPutsARejectedAmountBackAndStoresTheNewOne()
         Dim f = OpenWithOne()
+        Db.Exec("UPDATE Expense SET 備考 = NULL")
         Dim putBack As String = Nothing
         d.Answer(New Action(Of Form)(
             Sub(form)

@@ -31,6 +31,7 @@ Public Class ExpenseEdit
         detailbox.CommandText = "SELECT 備考 FROM Expense WHERE 支出ID = ?"
         detailbox.Parameters.AddWithValue("?", Expense.exid)
 
+        Try
         objConnection.Open()
 
         ' Each ExecuteScalar runs its query again, so the second group below repeats the four
@@ -38,17 +39,19 @@ Public Class ExpenseEdit
         Me.calenderbox.Value = calenderbox.ExecuteScalar
         Me.infobox.Text = infobox.ExecuteScalar
         Me.expensebox.Text = expensebox.ExecuteScalar
-        Me.detailbox.Text = detailbox.ExecuteScalar
+        Me.detailbox.Text = Convert.ToString(detailbox.ExecuteScalar)
 
         calex = calenderbox.ExecuteScalar
         infoex = infobox.ExecuteScalar
         exex = expensebox.ExecuteScalar
-        detailex = detailbox.ExecuteScalar
+        detailex = Convert.ToString(detailbox.ExecuteScalar)
         Expense.expdata = exex
         Expense.infodata = infoex
         Expense.detdata = detailex
 
+        Finally
         objConnection.Close()
+        End Try
     End Sub
 
     Private Sub expensebox_Leave(sender As Object, e As EventArgs) Handles expensebox.Leave
@@ -145,6 +148,7 @@ Public Class ExpenseEdit
                 detailbox.Parameters.AddWithValue("?", Me.detailbox.Text)
                 detailbox.Parameters.AddWithValue("?", Expense.exid)
 
+                Try
                 objConnection.Open()
                 ' Each update commits on its own, so a failure partway leaves the earlier columns
                 ' already written.
@@ -153,7 +157,9 @@ Public Class ExpenseEdit
                 expensebox.ExecuteNonQuery()
                 detailbox.ExecuteNonQuery()
 
+                Finally
                 objConnection.Close()
+                End Try
 
                 MessageBox.Show("編集しました")
 
