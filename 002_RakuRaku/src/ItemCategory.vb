@@ -34,13 +34,16 @@ Public Class ItemCategory
         ' OLE DB matches "?" placeholders by position, not by name, so parameters must be added in
         ' placeholder order.
         objCommand.Parameters.AddWithValue("@category", categorybox.Text)
-        'データベースに接続する。
-        objConnection.Open()
-        'SQLを実行する。
-        cnt = objCommand.ExecuteNonQuery()
-        MessageBox.Show(cnt & "件の商品カテゴリを追加しました")
-        'データベースを閉じる。
-        objConnection.Close()
+        Try
+            'データベースに接続する。
+            objConnection.Open()
+            'SQLを実行する。
+            cnt = objCommand.ExecuteNonQuery()
+            MessageBox.Show(cnt & "件の商品カテゴリを追加しました")
+        Finally
+            'データベースを閉じる。
+            objConnection.Dispose()
+        End Try
         '読み込み&ソート
         Try
             ' Reloads the table the grid is bound to, so the new row appears for the next
@@ -118,16 +121,26 @@ Public Class ItemCategory
             objCommand.Parameters.AddWithValue("@category", If(CATEGORY, ""))
             objCommand2.CommandText = "DELETE FROM Item WHERE カテゴリ = ?"
             objCommand2.Parameters.AddWithValue("@category", If(CATEGORY, ""))
-            'データベースに接続する。
-            objConnection.Open()
-            'SQLを実行する。
-            objCommand.ExecuteNonQuery()
-            ' Deletes the products filed under the same name. It runs after the category row is
-            ' gone, and the two statements share no transaction.
-            objCommand2.ExecuteNonQuery()
-            'データベースを閉じる。
-            objConnection.Close()
-            MessageBox.Show(CATEGORY & "のデータを削除しました")
+            Dim objTransaction As System.Data.OleDb.OleDbTransaction
+            Try
+                'データベースに接続する。
+                objConnection.Open()
+                objTransaction = objConnection.BeginTransaction()
+                objCommand.Transaction = objTransaction
+                objCommand2.Transaction = objTransaction
+                'SQLを実行する。
+                objCommand.ExecuteNonQuery()
+                ' Deletes the products filed under the same name. It runs after the category row is
+                ' gone, in the same transaction as the category delete.
+                objCommand2.ExecuteNonQuery()
+                objTransaction.Commit()
+                MessageBox.Show(CATEGORY & "のデータを削除しました")
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
+            Finally
+                'データベースを閉じる。未確定のトランザクションは閉じる際にロールバックされる。
+                objConnection.Dispose()
+            End Try
         End If
         '読み込み&ソート
         Try

@@ -1,5 +1,5 @@
-' Stand-in for the Jet OLE DB provider (System.Data.OleDb), which Mono lacks: OleDbConnection and
-' OleDbDataAdapter, with the members that the program and its table adapters call. The work goes to
+' Stand-in for the Jet OLE DB provider (System.Data.OleDb), which Mono lacks: OleDbConnection,
+' OleDbTransaction and OleDbDataAdapter, with the members that the program and its table adapters call. The work goes to
 ' SQLite through Mono.Data.Sqlite; the connection string's Data Source names the SQLite file as given.
 Imports System.Data.Common
 Imports Mono.Data.Sqlite
@@ -68,13 +68,50 @@ Namespace Global.System.Data.OleDb
             Return CreateCommand()
         End Function
 
+        Public Shadows Function BeginTransaction() As OleDbTransaction
+            Return New OleDbTransaction(Me, Sqlite.BeginTransaction())
+        End Function
+
         Protected Overrides Function BeginDbTransaction(ByVal isolationLevel As IsolationLevel) As DbTransaction
-            Return Sqlite.BeginTransaction(isolationLevel)
+            Return New OleDbTransaction(Me, Sqlite.BeginTransaction(isolationLevel))
         End Function
 
         Protected Overrides Sub Dispose(ByVal disposing As Boolean)
             If disposing Then Sqlite.Dispose()
             MyBase.Dispose(disposing)
+        End Sub
+    End Class
+
+    ''' <summary>SQLite's transaction on the connection: commands run inside it whether or not they name it.</summary>
+    Public Class OleDbTransaction
+        Inherits DbTransaction
+
+        Private ReadOnly owner As OleDbConnection
+        Private ReadOnly inner As SqliteTransaction
+
+        Friend Sub New(ByVal owner As OleDbConnection, ByVal inner As SqliteTransaction)
+            Me.owner = owner
+            Me.inner = inner
+        End Sub
+
+        Public Overrides ReadOnly Property IsolationLevel As IsolationLevel
+            Get
+                Return inner.IsolationLevel
+            End Get
+        End Property
+
+        Protected Overrides ReadOnly Property DbConnection As DbConnection
+            Get
+                Return owner
+            End Get
+        End Property
+
+        Public Overrides Sub Commit()
+            inner.Commit()
+        End Sub
+
+        Public Overrides Sub Rollback()
+            inner.Rollback()
         End Sub
     End Class
 
