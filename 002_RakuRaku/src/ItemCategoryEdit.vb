@@ -13,7 +13,7 @@ Public Class ItemCategoryEdit
             MessageBox.Show("記入されておりません")
         Else
             'DB接続の準備
-            Dim myconnect As New OleDbConnection
+            Using myconnect As New OleDbConnection
             myconnect.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\RakuRaku農業生活\RakuRaku.mdb"
             Dim myOleDbCommand As OleDbCommand = myconnect.CreateCommand
             Dim myOleDbCommand2 As OleDbCommand = myconnect.CreateCommand
@@ -55,6 +55,7 @@ Public Class ItemCategoryEdit
 
 
             End If
+            End Using
         End If
     End Sub
 
