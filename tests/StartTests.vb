@@ -86,6 +86,7 @@ Public Class StartTests
         Db.Exec("INSERT INTO Expense VALUES (?,'肥料',500,'',1)", New Date(thisYear, 2, 6))
         WritePastYear(thisYear - 1, 2000, 2160)
         WritePastYear(thisYear - 2, 7000, 7560)
+        IO.File.Delete("C:\RakuRaku農業生活\" & thisYear - 2 & "Expense.csv")
         Dim f = Dialogs.Open(New LookGraph())
         Choose(f.displaybox, "年間売上・年間支出")
         Choose(f.yearbox, CStr(thisYear))
@@ -96,7 +97,7 @@ Public Class StartTests
             d.Answer(RunsItself)
             f.submitbtn.PerformClick()
         Next
-        Assert.Equal({"\7,000", "\100"}, {f.salesLabel.Text, f.expenseLabel.Text})
+        Assert.Equal({"\7,000", "\"}, {f.salesLabel.Text, f.expenseLabel.Text})
         Assert.Equal(1L, Db.Scalar("SELECT COUNT(*) FROM TempOrder"))
     End Sub
 End Class

@@ -158,6 +158,7 @@ Public Class LookGraph
         Dim linepen3 As New Pen(linebrush3, 40)
         Dim borderpen As New Pen(Color.Silver, 1)   '一番大きい額の線
         Dim borderpen2 As New Pen(Color.DarkSalmon)   '半分の線
+        Try
 
         ' Gridlines are drawn every 50 px, each one tenth of the scale. y 0 is the full scale, and
         ' y 250, drawn with borderpen2, marks the half. The last row and column use 499 and 599
@@ -726,8 +727,8 @@ Public Class LookGraph
 
 
                 ' Both file names are built from the year text, as <year>Order.csv and
-                ' <year>Expense.csv in the program folder. The steps below run only when the
-                ' expense file exists. The order file on its own does not lead into them.
+                ' <year>Expense.csv in the program folder. The steps below run when either file
+                ' exists.
                 Dim checkordercsv As Boolean = My.Computer.FileSystem.FileExists("C:\RakuRaku農業生活\" & yearbox.Text & "Order.csv")
                 Dim checkexpensecsv As Boolean = My.Computer.FileSystem.FileExists("C:\RakuRaku農業生活\" & yearbox.Text & "Expense.csv")
                 '注文と支出それぞれファイルが存在しているか確認
@@ -743,7 +744,7 @@ Public Class LookGraph
 
                 'ここの意味は、一度でも実行されている場合は
                 '新しく読み込むことは無いということを表す
-                If checkexpensecsv = True Then
+                If checkordercsv = True Or checkexpensecsv = True Then
                     '既に一致している場合は変更なし
                     If checkordercsv = True Then
                         sr = New StreamReader("C:\RakuRaku農業生活\" & yearbox.Text & "Order.csv")
@@ -1286,9 +1287,23 @@ Public Class LookGraph
                     '     全体の数：500       = ひひたいｋかずち：　?
                     '    なので
                     '    500 / 全体の数　* ヒヒタイカズチ     = ?
+                Else
+                    MessageBox.Show(yearbox.Text & "年に登録された注文や支出はありませんでした。")
                 End If
             End If
         End If
 
+        Finally
+            linepen.Dispose()
+            linepen2.Dispose()
+            linepen3.Dispose()
+            borderpen.Dispose()
+            borderpen2.Dispose()
+            linebrush.Dispose()
+            linebrush2.Dispose()
+            linebrush3.Dispose()
+            linebrush4.Dispose()
+            g.Dispose()
+        End Try
     End Sub
 End Class
