@@ -85,11 +85,13 @@ Public Class OrderTests
         Dim f = OpenList()
         d.Answer(New Action(Of Form)(Sub(form)
                                          Dim edit = DirectCast(form, OrderEdit)
+                                         edit.pricebox.Text = ""
+                                         edit.addbtn.PerformClick()
                                          edit.ordernum.Value = 2
                                          edit.addbtn.PerformClick()
                                      End Sub))
         f.editbtn.PerformClick()
-        Assert.Contains("注文を編集しました。", d.Messages)
+        Assert.Equal({"記入された数値が間違っている可能性があります。もう一度お確かめ下さい。", "注文を編集しました。"}, d.Messages)
         Assert.Equal("2|666", Db.Scalar("SELECT 数量||'|'||小計 FROM MainOrder"))
         Assert.Equal(666D, f.MainOrderDataGridView.Rows(0).Cells(23).Value)
     End Sub

@@ -237,7 +237,7 @@ Public Class OrderEdit
 
     Private Sub addbtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles addbtn.Click
         ' A quantity of 0 is rejected here. The control itself caps the quantity at 10000.
-        If destbox.Text = Nothing Or itemcategorybox.Text = Nothing Or itembox.Text = Nothing Or ordernum.Value <= 0 Then
+        If destbox.Text = Nothing Or itemcategorybox.Text = Nothing Or itembox.Text = Nothing Or ordernum.Value <= 0 Or Not IsNumeric(pricebox.Text) Then
             MessageBox.Show("記入された数値が間違っている可能性があります。もう一度お確かめ下さい。")
         Else
             '消費税加算した上での合計
