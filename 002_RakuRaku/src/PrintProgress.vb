@@ -198,7 +198,7 @@ Public Class PrintProgress
                 ' YearChoice.yearnum.
                 Dim orderexistence As Boolean = My.Computer.FileSystem.FileExists("C:\RakuRaku農業生活\" + yearint.ToString() + "Order.csv")
                 If orderexistence = True Then
-                    Dim sr1 As New StreamReader("C:\RakuRaku農業生活\" + yearint.ToString() + "Order.csv")
+                    Using sr1 As New StreamReader("C:\RakuRaku農業生活\" + yearint.ToString() + "Order.csv")
                     Dim orderline As String
                     While sr1.EndOfStream = False 'データが続く限り取得する
                         orderline = sr1.ReadLine() '1行分のデータを取り出す
@@ -262,7 +262,7 @@ Public Class PrintProgress
                         Me.RakuRakuDataSet.Tables("TempOrder").Rows.Add(drM) '行の追加
                         readinginfo.Value += 1
                     End While
-                    sr1.Close()
+                    End Using
                 Else
                     ' Returns without calling Close, so the form stays open and nothing is saved.
                     ' The temp tables were already emptied in Load.
@@ -293,7 +293,7 @@ Public Class PrintProgress
             Else
                 Dim expenseexistence As Boolean = My.Computer.FileSystem.FileExists("C:\RakuRaku農業生活\" + yearint.ToString() + "Expense.csv")
                 If expenseexistence = True Then
-                    Dim sr1 As New StreamReader("C:\RakuRaku農業生活\" + yearint.ToString() + "Expense.csv")
+                    Using sr1 As New StreamReader("C:\RakuRaku農業生活\" + yearint.ToString() + "Expense.csv")
                     Dim expenseline As String
                     While sr1.EndOfStream = False 'データが続く限り取得する
                         expenseline = sr1.ReadLine() '1行分のデータを取り出す
@@ -311,7 +311,7 @@ Public Class PrintProgress
                         Me.RakuRakuDataSet.Tables("TempExpense").Rows.Add(drM) '行の追加
                         readinginfo.Value += 1
                     End While
-                    sr1.Close()
+                    End Using
                 Else
                     ' Returns without calling Close and without saving; TempExpense was already
                     ' emptied in Load.
@@ -382,7 +382,7 @@ Public Class PrintProgress
                 ' Unlike printnum 1, the path is built from Billing.yearnum, not yearint.
                 Dim orderexistence As Boolean = My.Computer.FileSystem.FileExists("C:\RakuRaku農業生活\" + Billing.yearnum.ToString() + "Order.csv")
                 If orderexistence = True Then
-                    Dim sr1 As New StreamReader("C:\RakuRaku農業生活\" + Billing.yearnum.ToString() + "Order.csv")
+                    Using sr1 As New StreamReader("C:\RakuRaku農業生活\" + Billing.yearnum.ToString() + "Order.csv")
                     Dim orderline As String
                     While sr1.EndOfStream = False 'データが続く限り取得する
                         orderline = sr1.ReadLine() '1行分のデータを取り出す
@@ -436,7 +436,7 @@ Public Class PrintProgress
                         Me.RakuRakuDataSet.Tables("TempOrder").Rows.Add(drM) '行の追加
                         readinginfo.Value += 1
                     End While
-                    sr1.Close()
+                    End Using
                 Else
                     MessageBox.Show("その年にご注文された品はありませんでした。")
                     Exit Sub
@@ -504,7 +504,7 @@ Public Class PrintProgress
                 ' The path is built from Slip.yearnum, not yearint.
                 Dim orderexistence As Boolean = My.Computer.FileSystem.FileExists("C:\RakuRaku農業生活\" + Slip.yearnum.ToString() + "Order.csv")
                 If orderexistence = True Then
-                    Dim sr1 As New StreamReader("C:\RakuRaku農業生活\" + Slip.yearnum.ToString() + "Order.csv")
+                    Using sr1 As New StreamReader("C:\RakuRaku農業生活\" + Slip.yearnum.ToString() + "Order.csv")
                     Dim orderline As String
                     While sr1.EndOfStream = False 'データが続く限り取得する
                         orderline = sr1.ReadLine() '1行分のデータを取り出す
@@ -558,7 +558,7 @@ Public Class PrintProgress
                         Me.RakuRakuDataSet.Tables("TempOrder").Rows.Add(drM) '行の追加
                         readinginfo.Value += 1
                     End While
-                    sr1.Close()
+                    End Using
                 Else
                     MessageBox.Show("その年にご注文された品はありませんでした。")
                     Exit Sub
