@@ -131,7 +131,7 @@ Public Class Progress
             Me.Close()
         Else
             If LookGraph.ordercheck = True Then
-                Dim orderch As New IO.StreamReader("C:\RakuRaku農業生活\" & LookGraph.yearnum & "Order.csv")
+                Using orderch As New IO.StreamReader("C:\RakuRaku農業生活\" & LookGraph.yearnum & "Order.csv")
                 Do Until orderch.EndOfStream
                     Dim orderstr As String = orderch.ReadLine
                     Dim val() As String = orderstr.Split(",")
@@ -188,10 +188,10 @@ Public Class Progress
                     Me.RakuRakuDataSet.Tables("TempOrder").Rows.Add(rr)
                     probar.Value += 1
                 Loop
-                orderch.Close()
+                End Using
             End If
             If LookGraph.expensecheck = True Then
-                Dim expensech As New IO.StreamReader("C:\RakuRaku農業生活\" & LookGraph.yearnum & "Expense.csv")
+                Using expensech As New IO.StreamReader("C:\RakuRaku農業生活\" & LookGraph.yearnum & "Expense.csv")
                 Do Until expensech.EndOfStream
                     Dim expensestr As String = expensech.ReadLine
                     Dim val() As String = expensestr.Split(",")
@@ -203,7 +203,7 @@ Public Class Progress
                     Me.RakuRakuDataSet.Tables("TempExpense").Rows.Add(rr)
                     probar.Value += 1
                 Loop
-                expensech.Close()
+                End Using
             End If
             ' This writes the rows added to TempOrder and TempExpense into the database. The rows
             ' already loaded by Fill are unchanged and are not sent again.
