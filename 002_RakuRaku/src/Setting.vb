@@ -168,8 +168,11 @@ Public Class Setting
                 selectownercmd.Parameters.AddWithValue("@mail", mailbox.Text)
                 selectownercmd.Parameters.AddWithValue("@url", urlbox.Text)
                 connect.Open()
-                selectownercmd.ExecuteNonQuery()
-                connect.Close()
+                Try
+                    selectownercmd.ExecuteNonQuery()
+                Finally
+                    connect.Close()
+                End Try
 
                 MessageBox.Show("オーナー情報を新しく登録しました")
             Else
@@ -191,14 +194,17 @@ Public Class Setting
                 updateurlcmd.CommandText = "UPDATE Owner SET ホームページ = ?"
                 updateurlcmd.Parameters.AddWithValue("@url", urlbox.Text)
                 connect.Open()
-                selectownercmd.ExecuteNonQuery()
-                updatepostcmd.ExecuteNonQuery()
-                updateaddresscmd.ExecuteNonQuery()
-                updatephonecmd.ExecuteNonQuery()
-                updatefaxcmd.ExecuteNonQuery()
-                updatemailcmd.ExecuteNonQuery()
-                updateurlcmd.ExecuteNonQuery()
-                connect.Close()
+                Try
+                    selectownercmd.ExecuteNonQuery()
+                    updatepostcmd.ExecuteNonQuery()
+                    updateaddresscmd.ExecuteNonQuery()
+                    updatephonecmd.ExecuteNonQuery()
+                    updatefaxcmd.ExecuteNonQuery()
+                    updatemailcmd.ExecuteNonQuery()
+                    updateurlcmd.ExecuteNonQuery()
+                Finally
+                    connect.Close()
+                End Try
                 MessageBox.Show("オーナー情報の設定を修正しました")
             End If
         End If
