@@ -36,8 +36,9 @@ Public Class YearChoice
         Dim cmd2 As New System.Data.OleDb.OleDbCommand
         cmd2.Connection = cn
         cmd2.CommandText = "SELECT 年度 FROM YearData ORDER BY 年度 DESC"
+        Dim dr2 As System.Data.OleDb.OleDbDataReader = Nothing
+        Try
         cn.Open()
-        Dim dr2 As System.Data.OleDb.OleDbDataReader
         dr2 = cmd2.ExecuteReader()
         '格納
         While (dr2.Read())
@@ -57,6 +58,11 @@ Public Class YearChoice
         cn.Open()
         cmd2.ExecuteNonQuery()
         cn.Close()
+        Finally
+            If dr2 IsNot Nothing Then dr2.Close()
+            cmd2.Dispose()
+            cn.Dispose()
+        End Try
 
     End Sub
 

@@ -92,6 +92,10 @@ Namespace Global.System.Data.OleDb
             Return reader.Read()
         End Function
 
+        Public Sub Close()
+            reader.Close()
+        End Sub
+
         Public ReadOnly Property FieldCount As Integer
             Get
                 Return reader.FieldCount
