@@ -114,6 +114,7 @@ Public Class LookData
                 'OrderDataGridにcsvファイルから
                 If orderExists = True Then
                     Dim orderscsv As StreamReader = New StreamReader("C:\RakuRaku農業生活\" & yearbox.Text & "Order.csv")
+                    Try
                     While Not (orderscsv.EndOfStream)
                         Dim line As String = orderscsv.ReadLine()
                         Dim orders() As String = line.Split(",")
@@ -121,20 +122,25 @@ Public Class LookData
                         ' throws and stops the load partway.
                         OrderDataGrid.Rows.Add(orders(1), orders(3), orders(12), orders(20), orders(22), orders(25)) '日付, 送り主, お届け先, 商品名, 数量, 合計
                     End While
+                    Finally
                     orderscsv.Close()
+                    End Try
 
                 End If
 
                 ' If a year's CSV file is missing, its grid stays empty with no message.
                 If expenseExists = True Then
                     Dim expensecsv As StreamReader = New StreamReader("C:\RakuRaku農業生活\" & yearbox.Text & "Expense.csv")
+                    Try
                     While Not (expensecsv.EndOfStream)
                         Dim line As String = expensecsv.ReadLine()
                         Dim expenses() As String = line.Split(",")
                         ' Each line must have at least 4 fields, or the index throws.
                         ExpenseDataGrid.Rows.Add(expenses(0), expenses(1), expenses(2), expenses(3)) '日付, 内訳, 支出額, 備考
                     End While
+                    Finally
                     expensecsv.Close()
+                    End Try
 
                 End If
             End If
