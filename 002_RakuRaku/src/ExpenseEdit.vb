@@ -70,6 +70,9 @@ Public Class ExpenseEdit
             ' A rejected amount reverts to the value loaded here, kept in Expense.expdata.
             expensebox.Text = Expense.expdata
 
+        ElseIf CDbl(expensebox.Text) > Int32.MaxValue OrElse CDbl(expensebox.Text) < Int32.MinValue Then
+            MessageBox.Show(Int32.MaxValue & "までの数値（金額)までしか記入することは出来ません。")
+            expensebox.Text = Expense.expdata
         End If
     End Sub
 

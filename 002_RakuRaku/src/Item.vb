@@ -90,6 +90,9 @@ Public Class Item
             ' Clearing the box makes the empty check in submitbtn_Click stop registration until a
             ' valid price is entered.
             pricebox.Text = Nothing
+        ElseIf CDbl(pricebox.Text) > Int32.MaxValue OrElse CDbl(pricebox.Text) < Int32.MinValue Then
+            MessageBox.Show(Int32.MaxValue & "までの数値（金額)までしか記入することは出来ません。")
+            pricebox.Text = Nothing
         End If
     End Sub
 
@@ -196,9 +199,8 @@ Public Class Item
         ' order of the ? marks.
         countCmd.Parameters.AddWithValue("?", itembox.Text)
         countCmd.Parameters.AddWithValue("?", categorybox.Text)
-        ' pricebox_Leave empties non-numeric text, and the empty check above stops before this
-        ' point, so CInt gets a numeric string here. A value beyond the Integer range makes CInt
-        ' throw.
+        ' pricebox_Leave empties non-numeric text and values beyond the Integer range, and the
+        ' empty check above stops before this point, so CInt gets a whole number here.
         countCmd.Parameters.AddWithValue("?", CInt(pricebox.Text))
         countCmd.Parameters.AddWithValue("?", salesPeriod)
         MySqlCon.Open()

@@ -344,6 +344,9 @@ Partial Public Class Order
             MessageBox.Show("数字以外の文字が記入されています。もう一度お確かめ下さい。" & "『\』『,』や小数点が含まれています。")
             ' A cleared price is later stored as 0 by addbtn_Click.
             Me.pricebox.Text = Nothing
+        ElseIf CDbl(Me.pricebox.Text) > Int32.MaxValue OrElse CDbl(Me.pricebox.Text) < Int32.MinValue Then
+            MessageBox.Show(Int32.MaxValue & "までの数値（金額)までしか記入することは出来ません。")
+            Me.pricebox.Text = Nothing
         End If
 
     End Sub

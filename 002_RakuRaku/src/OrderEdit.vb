@@ -207,6 +207,9 @@ Public Class OrderEdit
         If Not IsNumeric(pricebox.Text) Or chk > -1 Then
             MessageBox.Show("数字以外の文字が記入されています。もう一度お確かめ下さい。『\』『,』や小数点が含まれています。")
             pricebox.Text = Nothing
+        ElseIf CDbl(pricebox.Text) > Int32.MaxValue OrElse CDbl(pricebox.Text) < Int32.MinValue Then
+            MessageBox.Show(Int32.MaxValue & "までの数値（金額)までしか記入することは出来ません。")
+            pricebox.Text = Nothing
         End If
 
     End Sub
