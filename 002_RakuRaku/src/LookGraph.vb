@@ -345,73 +345,61 @@ Public Class LookGraph
                         ' largest month. The same rule is repeated for every month and in every
                         ' branch below.
                         salesM1 = CInt(500 - Int(salesM1 / sumsales * 500))
-                        salesM1 = CInt(salesM1)
                     End If
                     If salesM2 = 0 Then
                         salesM2 = 500
                     Else
                         salesM2 = CInt(500 - Int(salesM2 / sumsales * 500))
-                        salesM2 = CInt(salesM2)
                     End If
                     If salesM3 = 0 Then
                         salesM3 = 500
                     Else
                         salesM3 = CInt(500 - Int(salesM3 / sumsales * 500))
-                        salesM3 = CInt(salesM3)
                     End If
                     If salesM4 = 0 Then
                         salesM4 = 500
                     Else
                         salesM4 = CInt(500 - Int(salesM4 / sumsales * 500))
-                        salesM4 = CInt(salesM4)
                     End If
                     If salesM5 = 0 Then
                         salesM5 = 500
                     Else
                         salesM5 = CInt(500 - Int(salesM5 / sumsales * 500))
-                        salesM5 = CInt(salesM5)
                     End If
                     If salesM6 = 0 Then
                         salesM6 = 500
                     Else
                         salesM6 = CInt(500 - Int(salesM6 / sumsales * 500))
-                        salesM6 = CInt(salesM6)
                     End If
                     If salesM7 = 0 Then
                         salesM7 = 500
                     Else
                         salesM7 = CInt(500 - Int(salesM7 / sumsales * 500))
-                        salesM7 = CInt(salesM7)
                     End If
                     If salesM8 = 0 Then
                         salesM8 = 500
                     Else
                         salesM8 = CInt(500 - Int(salesM8 / sumsales * 500))
-                        salesM8 = CInt(salesM8)
                     End If
                     If salesM9 = 0 Then
                         salesM9 = 500
                     Else
                         salesM9 = CInt(500 - Int(salesM9 / sumsales * 500))
-                        salesM9 = CInt(salesM9)
                     End If
                     If salesM10 = 0 Then
                         salesM10 = 500
                     Else
                         salesM10 = CInt(500 - Int(salesM10 / sumsales * 500))
-                        salesM10 = CInt(salesM10)
                     End If
                     If salesM11 = 0 Then
                         salesM11 = 500
                     Else
                         salesM11 = CInt(500 - Int(salesM11 / sumsales * 500))
-                        salesM11 = CInt(salesM11)
                     End If
                     If salesM12 = 0 Then
                         salesM12 = 500
                     Else
                         salesM12 = CInt(500 - Int(salesM12 / sumsales * 500))
-                        salesM12 = CInt(salesM12)
                     End If
                     '線の数値が出るよ
                     ' 月にして下におろします。 12-最初の数値 　　８月が買ったら４になる
@@ -474,73 +462,61 @@ Public Class LookGraph
                         salesM1 = 500
                     Else
                         salesM1 = CInt(500 - Int(salesM1 / sumsales * 500))
-                        salesM1 = CInt(salesM1)
                     End If
                     If salesM2 = 0 Then
                         salesM2 = 500
                     Else
                         salesM2 = CInt(500 - Int(salesM2 / sumsales * 500))
-                        salesM2 = CInt(salesM2)
                     End If
                     If salesM3 = 0 Then
                         salesM3 = 500
                     Else
                         salesM3 = CInt(500 - Int(salesM3 / sumsales * 500))
-                        salesM3 = CInt(salesM3)
                     End If
                     If salesM4 = 0 Then
                         salesM4 = 500
                     Else
                         salesM4 = CInt(500 - Int(salesM4 / sumsales * 500))
-                        salesM4 = CInt(salesM4)
                     End If
                     If salesM5 = 0 Then
                         salesM5 = 500
                     Else
                         salesM5 = CInt(500 - Int(salesM5 / sumsales * 500))
-                        salesM5 = CInt(salesM5)
                     End If
                     If salesM6 = 0 Then
                         salesM6 = 500
                     Else
                         salesM6 = CInt(500 - Int(salesM6 / sumsales * 500))
-                        salesM6 = CInt(salesM6)
                     End If
                     If salesM7 = 0 Then
                         salesM7 = 500
                     Else
                         salesM7 = CInt(500 - Int(salesM7 / sumsales * 500))
-                        salesM7 = CInt(salesM7)
                     End If
                     If salesM8 = 0 Then
                         salesM8 = 500
                     Else
                         salesM8 = CInt(500 - Int(salesM8 / sumsales * 500))
-                        salesM8 = CInt(salesM8)
                     End If
                     If salesM9 = 0 Then
                         salesM9 = 500
                     Else
                         salesM9 = CInt(500 - Int(salesM9 / sumsales * 500))
-                        salesM9 = CInt(salesM9)
                     End If
                     If salesM10 = 0 Then
                         salesM10 = 500
                     Else
                         salesM10 = CInt(500 - Int(salesM10 / sumsales * 500))
-                        salesM10 = CInt(salesM10)
                     End If
                     If salesM11 = 0 Then
                         salesM11 = 500
                     Else
                         salesM11 = CInt(500 - Int(salesM11 / sumsales * 500))
-                        salesM11 = CInt(salesM11)
                     End If
                     If salesM12 = 0 Then
                         salesM12 = 500
                     Else
                         salesM12 = CInt(500 - Int(salesM12 / sumsales * 500))
-                        salesM12 = CInt(salesM12)
                     End If
                     g.DrawLine(linepen2, 35, 500, 35, salesM1)
                     g.DrawLine(linepen2, 85, 500, 85, salesM2)
@@ -626,73 +602,61 @@ Public Class LookGraph
                         salesM1 = 500
                     Else
                         salesM1 = CInt(500 - Int(salesM1 / sumsales * 500))
-                        salesM1 = CInt(salesM1)
                     End If
                     If salesM2 = 0 Then
                         salesM2 = 500
                     Else
                         salesM2 = CInt(500 - Int(salesM2 / sumsales * 500))
-                        salesM2 = CInt(salesM2)
                     End If
                     If salesM3 = 0 Then
                         salesM3 = 500
                     Else
                         salesM3 = CInt(500 - Int(salesM3 / sumsales * 500))
-                        salesM3 = CInt(salesM3)
                     End If
                     If salesM4 = 0 Then
                         salesM4 = 500
                     Else
                         salesM4 = CInt(500 - Int(salesM4 / sumsales * 500))
-                        salesM4 = CInt(salesM4)
                     End If
                     If salesM5 = 0 Then
                         salesM5 = 500
                     Else
                         salesM5 = CInt(500 - Int(salesM5 / sumsales * 500))
-                        salesM5 = CInt(salesM5)
                     End If
                     If salesM6 = 0 Then
                         salesM6 = 500
                     Else
                         salesM6 = CInt(500 - Int(salesM6 / sumsales * 500))
-                        salesM6 = CInt(salesM6)
                     End If
                     If salesM7 = 0 Then
                         salesM7 = 500
                     Else
                         salesM7 = CInt(500 - Int(salesM7 / sumsales * 500))
-                        salesM7 = CInt(salesM7)
                     End If
                     If salesM8 = 0 Then
                         salesM8 = 500
                     Else
                         salesM8 = CInt(500 - Int(salesM8 / sumsales * 500))
-                        salesM8 = CInt(salesM8)
                     End If
                     If salesM9 = 0 Then
                         salesM9 = 500
                     Else
                         salesM9 = CInt(500 - Int(salesM9 / sumsales * 500))
-                        salesM9 = CInt(salesM9)
                     End If
                     If salesM10 = 0 Then
                         salesM10 = 500
                     Else
                         salesM10 = CInt(500 - Int(salesM10 / sumsales * 500))
-                        salesM10 = CInt(salesM10)
                     End If
                     If salesM11 = 0 Then
                         salesM11 = 500
                     Else
                         salesM11 = CInt(500 - Int(salesM11 / sumsales * 500))
-                        salesM11 = CInt(salesM11)
                     End If
                     If salesM12 = 0 Then
                         salesM12 = 500
                     Else
                         salesM12 = CInt(500 - Int(salesM12 / sumsales * 500))
-                        salesM12 = CInt(salesM12)
                     End If
                     '線の数値が出るよ
                     ' 月にして下におろします。 12-最初の数値 　　８月が買ったら４になる
@@ -918,73 +882,61 @@ Public Class LookGraph
                             salesM1 = 500
                         Else
                             salesM1 = CInt(500 - Int(salesM1 / sumsales2 * 500))
-                            salesM1 = CInt(salesM1)
                         End If
                         If salesM2 = 0 Then
                             salesM2 = 500
                         Else
                             salesM2 = CInt(500 - Int(salesM2 / sumsales2 * 500))
-                            salesM2 = CInt(salesM2)
                         End If
                         If salesM3 = 0 Then
                             salesM3 = 500
                         Else
                             salesM3 = CInt(500 - Int(salesM3 / sumsales2 * 500))
-                            salesM3 = CInt(salesM3)
                         End If
                         If salesM4 = 0 Then
                             salesM4 = 500
                         Else
                             salesM4 = CInt(500 - Int(salesM4 / sumsales2 * 500))
-                            salesM4 = CInt(salesM4)
                         End If
                         If salesM5 = 0 Then
                             salesM5 = 500
                         Else
                             salesM5 = CInt(500 - Int(salesM5 / sumsales2 * 500))
-                            salesM5 = CInt(salesM5)
                         End If
                         If salesM6 = 0 Then
                             salesM6 = 500
                         Else
                             salesM6 = CInt(500 - Int(salesM6 / sumsales2 * 500))
-                            salesM6 = CInt(salesM6)
                         End If
                         If salesM7 = 0 Then
                             salesM7 = 500
                         Else
                             salesM7 = CInt(500 - Int(salesM7 / sumsales2 * 500))
-                            salesM7 = CInt(salesM7)
                         End If
                         If salesM8 = 0 Then
                             salesM8 = 500
                         Else
                             salesM8 = CInt(500 - Int(salesM8 / sumsales2 * 500))
-                            salesM8 = CInt(salesM8)
                         End If
                         If salesM9 = 0 Then
                             salesM9 = 500
                         Else
                             salesM9 = CInt(500 - Int(salesM9 / sumsales2 * 500))
-                            salesM9 = CInt(salesM9)
                         End If
                         If salesM10 = 0 Then
                             salesM10 = 500
                         Else
                             salesM10 = CInt(500 - Int(salesM10 / sumsales2 * 500))
-                            salesM10 = CInt(salesM10)
                         End If
                         If salesM11 = 0 Then
                             salesM11 = 500
                         Else
                             salesM11 = CInt(500 - Int(salesM11 / sumsales2 * 500))
-                            salesM11 = CInt(salesM11)
                         End If
                         If salesM12 = 0 Then
                             salesM12 = 500
                         Else
                             salesM12 = CInt(500 - Int(salesM12 / sumsales2 * 500))
-                            salesM12 = CInt(salesM12)
                         End If
                         '線の数値が出るよ
                         ' 月にして下におろします。 12-最初の数値 　　８月が買ったら４になる
@@ -1050,73 +1002,61 @@ Public Class LookGraph
                             salesM1 = 500
                         Else
                             salesM1 = CInt(500 - Int(salesM1 / sumsales2 * 500))
-                            salesM1 = CInt(salesM1)
                         End If
                         If salesM2 = 0 Then
                             salesM2 = 500
                         Else
                             salesM2 = CInt(500 - Int(salesM2 / sumsales2 * 500))
-                            salesM2 = CInt(salesM2)
                         End If
                         If salesM3 = 0 Then
                             salesM3 = 500
                         Else
                             salesM3 = CInt(500 - Int(salesM3 / sumsales2 * 500))
-                            salesM3 = CInt(salesM3)
                         End If
                         If salesM4 = 0 Then
                             salesM4 = 500
                         Else
                             salesM4 = CInt(500 - Int(salesM4 / sumsales2 * 500))
-                            salesM4 = CInt(salesM4)
                         End If
                         If salesM5 = 0 Then
                             salesM5 = 500
                         Else
                             salesM5 = CInt(500 - Int(salesM5 / sumsales2 * 500))
-                            salesM5 = CInt(salesM5)
                         End If
                         If salesM6 = 0 Then
                             salesM6 = 500
                         Else
                             salesM6 = CInt(500 - Int(salesM6 / sumsales2 * 500))
-                            salesM6 = CInt(salesM6)
                         End If
                         If salesM7 = 0 Then
                             salesM7 = 500
                         Else
                             salesM7 = CInt(500 - Int(salesM7 / sumsales2 * 500))
-                            salesM7 = CInt(salesM7)
                         End If
                         If salesM8 = 0 Then
                             salesM8 = 500
                         Else
                             salesM8 = CInt(500 - Int(salesM8 / sumsales2 * 500))
-                            salesM8 = CInt(salesM8)
                         End If
                         If salesM9 = 0 Then
                             salesM9 = 500
                         Else
                             salesM9 = CInt(500 - Int(salesM9 / sumsales2 * 500))
-                            salesM9 = CInt(salesM9)
                         End If
                         If salesM10 = 0 Then
                             salesM10 = 500
                         Else
                             salesM10 = CInt(500 - Int(salesM10 / sumsales2 * 500))
-                            salesM10 = CInt(salesM10)
                         End If
                         If salesM11 = 0 Then
                             salesM11 = 500
                         Else
                             salesM11 = CInt(500 - Int(salesM11 / sumsales2 * 500))
-                            salesM11 = CInt(salesM11)
                         End If
                         If salesM12 = 0 Then
                             salesM12 = 500
                         Else
                             salesM12 = CInt(500 - Int(salesM12 / sumsales2 * 500))
-                            salesM12 = CInt(salesM12)
                         End If
                         'n線の数値が出るよ
                         ' 月にして下におろします。 12-最初の数値 　　８月が買ったら４になる
@@ -1200,73 +1140,61 @@ Public Class LookGraph
                             salesM1 = 500
                         Else
                             salesM1 = CInt(500 - Int(salesM1 / sumsales2 * 500))
-                            salesM1 = CInt(salesM1)
                         End If
                         If salesM2 = 0 Then
                             salesM2 = 500
                         Else
                             salesM2 = CInt(500 - Int(salesM2 / sumsales2 * 500))
-                            salesM2 = CInt(salesM2)
                         End If
                         If salesM3 = 0 Then
                             salesM3 = 500
                         Else
                             salesM3 = CInt(500 - Int(salesM3 / sumsales2 * 500))
-                            salesM3 = CInt(salesM3)
                         End If
                         If salesM4 = 0 Then
                             salesM4 = 500
                         Else
                             salesM4 = CInt(500 - Int(salesM4 / sumsales2 * 500))
-                            salesM4 = CInt(salesM4)
                         End If
                         If salesM5 = 0 Then
                             salesM5 = 500
                         Else
                             salesM5 = CInt(500 - Int(salesM5 / sumsales2 * 500))
-                            salesM5 = CInt(salesM5)
                         End If
                         If salesM6 = 0 Then
                             salesM6 = 500
                         Else
                             salesM6 = CInt(500 - Int(salesM6 / sumsales2 * 500))
-                            salesM6 = CInt(salesM6)
                         End If
                         If salesM7 = 0 Then
                             salesM7 = 500
                         Else
                             salesM7 = CInt(500 - Int(salesM7 / sumsales2 * 500))
-                            salesM7 = CInt(salesM7)
                         End If
                         If salesM8 = 0 Then
                             salesM8 = 500
                         Else
                             salesM8 = CInt(500 - Int(salesM8 / sumsales2 * 500))
-                            salesM8 = CInt(salesM8)
                         End If
                         If salesM9 = 0 Then
                             salesM9 = 500
                         Else
                             salesM9 = CInt(500 - Int(salesM9 / sumsales2 * 500))
-                            salesM9 = CInt(salesM9)
                         End If
                         If salesM10 = 0 Then
                             salesM10 = 500
                         Else
                             salesM10 = CInt(500 - Int(salesM10 / sumsales2 * 500))
-                            salesM10 = CInt(salesM10)
                         End If
                         If salesM11 = 0 Then
                             salesM11 = 500
                         Else
                             salesM11 = CInt(500 - Int(salesM11 / sumsales2 * 500))
-                            salesM11 = CInt(salesM11)
                         End If
                         If salesM12 = 0 Then
                             salesM12 = 500
                         Else
                             salesM12 = CInt(500 - Int(salesM12 / sumsales2 * 500))
-                            salesM12 = CInt(salesM12)
                         End If
                         '線の数値が出るよ
                         ' 月にして下におろします。 12-最初の数値 　　８月が買ったら４になる
