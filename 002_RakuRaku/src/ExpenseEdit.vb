@@ -14,37 +14,35 @@ Public Class ExpenseEdit
         With objConnection
             .ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=C:\RakuRaku農業生活\RakuRaku.mdb"
         End With
-        ' These local commands reuse the control names and hide the form's fields, so the controls
-        ' are reached only through Me.
-        Dim calenderbox As OleDbCommand = objConnection.CreateCommand
-        Dim infobox As OleDbCommand = objConnection.CreateCommand
-        Dim expensebox As OleDbCommand = objConnection.CreateCommand
-        Dim detailbox As OleDbCommand = objConnection.CreateCommand
+        Dim calendercmd As OleDbCommand = objConnection.CreateCommand
+        Dim infocmd As OleDbCommand = objConnection.CreateCommand
+        Dim expensecmd As OleDbCommand = objConnection.CreateCommand
+        Dim detailcmd As OleDbCommand = objConnection.CreateCommand
 
-        calenderbox.CommandText = "SELECT 日付 FROM Expense WHERE 支出ID = ?"
+        calendercmd.CommandText = "SELECT 日付 FROM Expense WHERE 支出ID = ?"
         ' OLE DB matches ? placeholders by the order parameters are added, not by their names.
-        calenderbox.Parameters.AddWithValue("?", Expense.exid)
-        infobox.CommandText = "SELECT 内訳 FROM Expense WHERE 支出ID = ?"
-        infobox.Parameters.AddWithValue("?", Expense.exid)
-        expensebox.CommandText = "SELECT 支出 FROM Expense WHERE 支出ID = ?"
-        expensebox.Parameters.AddWithValue("?", Expense.exid)
-        detailbox.CommandText = "SELECT 備考 FROM Expense WHERE 支出ID = ?"
-        detailbox.Parameters.AddWithValue("?", Expense.exid)
+        calendercmd.Parameters.AddWithValue("?", Expense.exid)
+        infocmd.CommandText = "SELECT 内訳 FROM Expense WHERE 支出ID = ?"
+        infocmd.Parameters.AddWithValue("?", Expense.exid)
+        expensecmd.CommandText = "SELECT 支出 FROM Expense WHERE 支出ID = ?"
+        expensecmd.Parameters.AddWithValue("?", Expense.exid)
+        detailcmd.CommandText = "SELECT 備考 FROM Expense WHERE 支出ID = ?"
+        detailcmd.Parameters.AddWithValue("?", Expense.exid)
 
         Try
         objConnection.Open()
 
         ' Each ExecuteScalar runs its query again, so the second group below repeats the four
         ' reads rather than reusing these results.
-        Me.calenderbox.Value = calenderbox.ExecuteScalar
-        Me.infobox.Text = infobox.ExecuteScalar
-        Me.expensebox.Text = expensebox.ExecuteScalar
-        Me.detailbox.Text = Convert.ToString(detailbox.ExecuteScalar)
+        Me.calenderbox.Value = calendercmd.ExecuteScalar
+        Me.infobox.Text = infocmd.ExecuteScalar
+        Me.expensebox.Text = expensecmd.ExecuteScalar
+        Me.detailbox.Text = Convert.ToString(detailcmd.ExecuteScalar)
 
-        calex = calenderbox.ExecuteScalar
-        infoex = infobox.ExecuteScalar
-        exex = expensebox.ExecuteScalar
-        detailex = Convert.ToString(detailbox.ExecuteScalar)
+        calex = calendercmd.ExecuteScalar
+        infoex = infocmd.ExecuteScalar
+        exex = expensecmd.ExecuteScalar
+        detailex = Convert.ToString(detailcmd.ExecuteScalar)
         Expense.expdata = exex
         Expense.infodata = infoex
         Expense.detdata = detailex
@@ -127,38 +125,34 @@ Public Class ExpenseEdit
                 With objConnection
                     .ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=C:\RakuRaku農業生活\RakuRaku.mdb"
                 End With
-                Dim dateday As Date
-                dateday = Me.calenderbox.Text
-                Dim calenderbox As OleDbCommand = objConnection.CreateCommand
-                Dim infobox As OleDbCommand = objConnection.CreateCommand
-                Dim expensebox As OleDbCommand = objConnection.CreateCommand
-                Dim detailbox As OleDbCommand = objConnection.CreateCommand
+                Dim calendercmd As OleDbCommand = objConnection.CreateCommand
+                Dim infocmd As OleDbCommand = objConnection.CreateCommand
+                Dim expensecmd As OleDbCommand = objConnection.CreateCommand
+                Dim detailcmd As OleDbCommand = objConnection.CreateCommand
 
-                Dim ymd As Date = Me.calenderbox.Text
-
-                calenderbox.CommandText = "UPDATE Expense SET 日付 = ? WHERE 支出ID = ?"
+                calendercmd.CommandText = "UPDATE Expense SET 日付 = ? WHERE 支出ID = ?"
                 ' The date parameter must be added before the ID to match the placeholder order in
                 ' the SET and WHERE clauses.
-                calenderbox.Parameters.Add("?", OleDbType.Date).Value = Me.calenderbox.Value
-                calenderbox.Parameters.AddWithValue("?", Expense.exid)
-                infobox.CommandText = "UPDATE Expense SET 内訳 = ? WHERE 支出ID = ?"
-                infobox.Parameters.AddWithValue("?", Me.infobox.Text)
-                infobox.Parameters.AddWithValue("?", Expense.exid)
-                expensebox.CommandText = "UPDATE Expense SET 支出 = ? WHERE 支出ID = ?"
-                expensebox.Parameters.AddWithValue("?", Me.expensebox.Text)
-                expensebox.Parameters.AddWithValue("?", Expense.exid)
-                detailbox.CommandText = "UPDATE Expense SET 備考 = ? WHERE 支出ID = ?"
-                detailbox.Parameters.AddWithValue("?", Me.detailbox.Text)
-                detailbox.Parameters.AddWithValue("?", Expense.exid)
+                calendercmd.Parameters.Add("?", OleDbType.Date).Value = Me.calenderbox.Value
+                calendercmd.Parameters.AddWithValue("?", Expense.exid)
+                infocmd.CommandText = "UPDATE Expense SET 内訳 = ? WHERE 支出ID = ?"
+                infocmd.Parameters.AddWithValue("?", Me.infobox.Text)
+                infocmd.Parameters.AddWithValue("?", Expense.exid)
+                expensecmd.CommandText = "UPDATE Expense SET 支出 = ? WHERE 支出ID = ?"
+                expensecmd.Parameters.AddWithValue("?", Me.expensebox.Text)
+                expensecmd.Parameters.AddWithValue("?", Expense.exid)
+                detailcmd.CommandText = "UPDATE Expense SET 備考 = ? WHERE 支出ID = ?"
+                detailcmd.Parameters.AddWithValue("?", Me.detailbox.Text)
+                detailcmd.Parameters.AddWithValue("?", Expense.exid)
 
                 Try
                 objConnection.Open()
                 ' Each update commits on its own, so a failure partway leaves the earlier columns
                 ' already written.
-                calenderbox.ExecuteNonQuery()
-                infobox.ExecuteNonQuery()
-                expensebox.ExecuteNonQuery()
-                detailbox.ExecuteNonQuery()
+                calendercmd.ExecuteNonQuery()
+                infocmd.ExecuteNonQuery()
+                expensecmd.ExecuteNonQuery()
+                detailcmd.ExecuteNonQuery()
 
                 Finally
                 objConnection.Close()
