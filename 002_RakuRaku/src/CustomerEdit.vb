@@ -42,40 +42,40 @@ Public Class CustomerEdit
 
         db_con.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\RakuRaku農業生活\RakuRaku.mdb"
 
-        Dim db_command As New OleDbCommand
-        Dim db_com As New OleDbCommand
-        Dim db_comm As New OleDbCommand
-        Dim db_c As New OleDbCommand
-        Dim db_co As New OleDbCommand
-        Dim db_comma As New OleDbCommand
-        Dim db_comman As New OleDbCommand
+        Dim db_name As New OleDbCommand
+        Dim db_furigana As New OleDbCommand
+        Dim db_renmei As New OleDbCommand
+        Dim db_post As New OleDbCommand
+        Dim db_address1 As New OleDbCommand
+        Dim db_address2 As New OleDbCommand
+        Dim db_phone As New OleDbCommand
         Dim db_fax As New OleDbCommand
 
-        db_command.Connection = db_con
-        db_com.Connection = db_con
-        db_comm.Connection = db_con
-        db_c.Connection = db_con
-        db_co.Connection = db_con
-        db_comma.Connection = db_con
-        db_comman.Connection = db_con
+        db_name.Connection = db_con
+        db_furigana.Connection = db_con
+        db_renmei.Connection = db_con
+        db_post.Connection = db_con
+        db_address1.Connection = db_con
+        db_address2.Connection = db_con
+        db_phone.Connection = db_con
         db_fax.Connection = db_con
 
-        PrepareCommand(db_command, "SELECT 名前 FROM Customer WHERE ID = ?", Customer.idnum)
-        PrepareCommand(db_com, "SELECT フリガナ FROM Customer WHERE ID = ?", Customer.idnum)
-        PrepareCommand(db_comm, "SELECT 連名 FROM Customer WHERE ID = ?", Customer.idnum)
-        PrepareCommand(db_c, "SELECT 郵便番号 FROM Customer WHERE ID = ?", Customer.idnum)
-        PrepareCommand(db_co, "SELECT 住所1 FROM Customer WHERE ID = ?", Customer.idnum)
-        PrepareCommand(db_comma, "SELECT 住所2 FROM Customer WHERE ID = ?", Customer.idnum)
-        PrepareCommand(db_comman, "SELECT 電話番号 FROM Customer WHERE ID = ?", Customer.idnum)
+        PrepareCommand(db_name, "SELECT 名前 FROM Customer WHERE ID = ?", Customer.idnum)
+        PrepareCommand(db_furigana, "SELECT フリガナ FROM Customer WHERE ID = ?", Customer.idnum)
+        PrepareCommand(db_renmei, "SELECT 連名 FROM Customer WHERE ID = ?", Customer.idnum)
+        PrepareCommand(db_post, "SELECT 郵便番号 FROM Customer WHERE ID = ?", Customer.idnum)
+        PrepareCommand(db_address1, "SELECT 住所1 FROM Customer WHERE ID = ?", Customer.idnum)
+        PrepareCommand(db_address2, "SELECT 住所2 FROM Customer WHERE ID = ?", Customer.idnum)
+        PrepareCommand(db_phone, "SELECT 電話番号 FROM Customer WHERE ID = ?", Customer.idnum)
         PrepareCommand(db_fax, "SELECT Fax番号 FROM Customer WHERE ID = ?", Customer.idnum)
 
         db_con.Open()
 
         Dim faxnumberarray() As String = Nothing
-        Dim post As String = db_c.ExecuteScalar
+        Dim post As String = db_post.ExecuteScalar
         Dim telephone As String
         Dim faxnumber As String
-        telephone = db_comman.ExecuteScalar
+        telephone = db_phone.ExecuteScalar
         faxnumber = db_fax.ExecuteScalar
         ' The stored postal code must split on "-" into at least two parts and the phone number
         ' into at least three. A value of any other shape throws when indexed below.
@@ -86,13 +86,13 @@ Public Class CustomerEdit
         If faxnumber <> vbNullString Then
             faxnumberarray = faxnumber.Split("-")
         End If
-        dname = db_command.ExecuteScalar
-        dfurigana = db_com.ExecuteScalar
-        drenmei = db_comm.ExecuteScalar
+        dname = db_name.ExecuteScalar
+        dfurigana = db_furigana.ExecuteScalar
+        drenmei = db_renmei.ExecuteScalar
         dpost1 = postarray(0)
         dpost2 = postarray(1)
-        daddress1 = db_co.ExecuteScalar
-        daddress2 = db_comma.ExecuteScalar
+        daddress1 = db_address1.ExecuteScalar
+        daddress2 = db_address2.ExecuteScalar
         dphone1 = telephonearray(0)
         dphone2 = telephonearray(1)
         dphone3 = telephonearray(2)
@@ -106,15 +106,15 @@ Public Class CustomerEdit
             dfax3 = faxnumberarray(2)
         End If
 
-        namebox.Text = db_command.ExecuteScalar
-        furiganabox.Text = db_com.ExecuteScalar
-        renmeibox.Text = db_comm.ExecuteScalar
+        namebox.Text = db_name.ExecuteScalar
+        furiganabox.Text = db_furigana.ExecuteScalar
+        renmeibox.Text = db_renmei.ExecuteScalar
 
 
         postbox1.Text = postarray(0)
         postbox2.Text = postarray(1)
-        addressbox1.Text = db_co.ExecuteScalar
-        addressbox2.Text = db_comma.ExecuteScalar
+        addressbox1.Text = db_address1.ExecuteScalar
+        addressbox2.Text = db_address2.ExecuteScalar
 
         phonebox1.Text = telephonearray(0)
         phonebox2.Text = telephonearray(1)
@@ -537,34 +537,34 @@ Public Class CustomerEdit
 
                     db_con.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\RakuRaku農業生活\RakuRaku.mdb"
 
-                    Dim db_command As New OleDbCommand
-                    Dim db_com As New OleDbCommand
-                    Dim db_comm As New OleDbCommand
-                    Dim db_c As New OleDbCommand
-                    Dim db_co As New OleDbCommand
-                    Dim db_comma As New OleDbCommand
-                    Dim db_comman As New OleDbCommand
+                    Dim db_name As New OleDbCommand
+                    Dim db_furigana As New OleDbCommand
+                    Dim db_renmei As New OleDbCommand
+                    Dim db_post As New OleDbCommand
+                    Dim db_address1 As New OleDbCommand
+                    Dim db_address2 As New OleDbCommand
+                    Dim db_phone As New OleDbCommand
                     Dim db_fax As New OleDbCommand
 
-                    db_command.Connection = db_con
-                    db_com.Connection = db_con
-                    db_comm.Connection = db_con
-                    db_c.Connection = db_con
-                    db_co.Connection = db_con
-                    db_comma.Connection = db_con
-                    db_comman.Connection = db_con
+                    db_name.Connection = db_con
+                    db_furigana.Connection = db_con
+                    db_renmei.Connection = db_con
+                    db_post.Connection = db_con
+                    db_address1.Connection = db_con
+                    db_address2.Connection = db_con
+                    db_phone.Connection = db_con
                     db_fax.Connection = db_con
 
-                    PrepareCommand(db_command, "UPDATE Customer SET 名前 = ? WHERE ID = ?", namebox.Text, Customer.idnum)
-                    PrepareCommand(db_com, "UPDATE Customer SET フリガナ = ? WHERE ID = ?", furiganabox.Text, Customer.idnum)
-                    PrepareCommand(db_comm, "UPDATE Customer SET 連名 = ? WHERE ID = ?", renmeibox.Text, Customer.idnum)
+                    PrepareCommand(db_name, "UPDATE Customer SET 名前 = ? WHERE ID = ?", namebox.Text, Customer.idnum)
+                    PrepareCommand(db_furigana, "UPDATE Customer SET フリガナ = ? WHERE ID = ?", furiganabox.Text, Customer.idnum)
+                    PrepareCommand(db_renmei, "UPDATE Customer SET 連名 = ? WHERE ID = ?", renmeibox.Text, Customer.idnum)
                     ' The postal code is stored as "NNN-NNNN", the shape that Load splits on "-".
-                    PrepareCommand(db_c, "UPDATE Customer SET 郵便番号 = ? WHERE ID = ?", postbox1.Text & "-" & postbox2.Text, Customer.idnum)
-                    PrepareCommand(db_co, "UPDATE Customer SET 住所1 = ? WHERE ID = ?", addressbox1.Text, Customer.idnum)
-                    PrepareCommand(db_comma, "UPDATE Customer SET 住所2 = ? WHERE ID = ?", addressbox2.Text, Customer.idnum)
+                    PrepareCommand(db_post, "UPDATE Customer SET 郵便番号 = ? WHERE ID = ?", postbox1.Text & "-" & postbox2.Text, Customer.idnum)
+                    PrepareCommand(db_address1, "UPDATE Customer SET 住所1 = ? WHERE ID = ?", addressbox1.Text, Customer.idnum)
+                    PrepareCommand(db_address2, "UPDATE Customer SET 住所2 = ? WHERE ID = ?", addressbox2.Text, Customer.idnum)
                     ' The phone number is stored as three parts joined by "-", the shape that Load
                     ' expects.
-                    PrepareCommand(db_comman, "UPDATE Customer SET 電話番号 = ? WHERE ID = ?", phonebox1.Text & "-" & phonebox2.Text & "-" & phonebox3.Text, Customer.idnum)
+                    PrepareCommand(db_phone, "UPDATE Customer SET 電話番号 = ? WHERE ID = ?", phonebox1.Text & "-" & phonebox2.Text & "-" & phonebox3.Text, Customer.idnum)
 
                     ' An empty fax is written as the literal '' with no parameter, so this command
                     ' binds only the ID.
@@ -577,73 +577,73 @@ Public Class CustomerEdit
                     ' run before it stay in the database.
                     Try
                     db_con.Open()
-                    db_command.ExecuteNonQuery()
-                    db_com.ExecuteNonQuery()
-                    db_comm.ExecuteNonQuery()
-                    db_c.ExecuteNonQuery()
-                    db_co.ExecuteNonQuery()
-                    db_comma.ExecuteNonQuery()
-                    db_comman.ExecuteNonQuery()
+                    db_name.ExecuteNonQuery()
+                    db_furigana.ExecuteNonQuery()
+                    db_renmei.ExecuteNonQuery()
+                    db_post.ExecuteNonQuery()
+                    db_address1.ExecuteNonQuery()
+                    db_address2.ExecuteNonQuery()
+                    db_phone.ExecuteNonQuery()
                     db_fax.ExecuteNonQuery()
                     db_con.Close()
 
                     ' The same customer ID is matched against 送り主ID here and against お届け先ID below,
                     ' so every shipping row that names this customer as sender or as recipient
                     ' gets the new details.
-                    PrepareCommand(db_command, "UPDATE Sender SET 送り主 = ? WHERE 送り主ID = ?", namebox.Text, Customer.idnum)
-                    PrepareCommand(db_com, "UPDATE Sender SET 送り主フリガナ = ? WHERE 送り主ID = ?", furiganabox.Text, Customer.idnum)
-                    PrepareCommand(db_comm, "UPDATE Sender SET 送り主連名 = ? WHERE 送り主ID = ?", renmeibox.Text, Customer.idnum)
-                    PrepareCommand(db_c, "UPDATE Sender SET 送り主郵便番号 = ? WHERE 送り主ID = ?", postbox1.Text & "-" & postbox2.Text, Customer.idnum)
-                    PrepareCommand(db_co, "UPDATE Sender SET 送り主住所1 = ? WHERE 送り主ID = ?", addressbox1.Text, Customer.idnum)
-                    PrepareCommand(db_comma, "UPDATE Sender SET 送り主住所2 = ? WHERE 送り主ID = ?", addressbox2.Text, Customer.idnum)
-                    PrepareCommand(db_comman, "UPDATE Sender SET 送り主電話番号 = ? WHERE 送り主ID = ?", phonebox1.Text & "-" & phonebox2.Text & "-" & phonebox3.Text, Customer.idnum)
+                    PrepareCommand(db_name, "UPDATE Sender SET 送り主 = ? WHERE 送り主ID = ?", namebox.Text, Customer.idnum)
+                    PrepareCommand(db_furigana, "UPDATE Sender SET 送り主フリガナ = ? WHERE 送り主ID = ?", furiganabox.Text, Customer.idnum)
+                    PrepareCommand(db_renmei, "UPDATE Sender SET 送り主連名 = ? WHERE 送り主ID = ?", renmeibox.Text, Customer.idnum)
+                    PrepareCommand(db_post, "UPDATE Sender SET 送り主郵便番号 = ? WHERE 送り主ID = ?", postbox1.Text & "-" & postbox2.Text, Customer.idnum)
+                    PrepareCommand(db_address1, "UPDATE Sender SET 送り主住所1 = ? WHERE 送り主ID = ?", addressbox1.Text, Customer.idnum)
+                    PrepareCommand(db_address2, "UPDATE Sender SET 送り主住所2 = ? WHERE 送り主ID = ?", addressbox2.Text, Customer.idnum)
+                    PrepareCommand(db_phone, "UPDATE Sender SET 送り主電話番号 = ? WHERE 送り主ID = ?", phonebox1.Text & "-" & phonebox2.Text & "-" & phonebox3.Text, Customer.idnum)
                     If faxbox1.Text = "" Then
                         PrepareCommand(db_fax, "UPDATE Sender SET 送り主Fax番号 ='' WHERE 送り主ID = ?", Customer.idnum)
                     Else
                         PrepareCommand(db_fax, "UPDATE Sender SET 送り主Fax番号 = ? WHERE 送り主ID = ?", faxbox1.Text & "-" & faxbox2.Text & "-" & faxbox3.Text, Customer.idnum)
                     End If
                     db_con.Open()
-                    db_command.ExecuteNonQuery()
-                    db_com.ExecuteNonQuery()
-                    db_comm.ExecuteNonQuery()
-                    db_c.ExecuteNonQuery()
-                    db_co.ExecuteNonQuery()
-                    db_comma.ExecuteNonQuery()
-                    db_comman.ExecuteNonQuery()
+                    db_name.ExecuteNonQuery()
+                    db_furigana.ExecuteNonQuery()
+                    db_renmei.ExecuteNonQuery()
+                    db_post.ExecuteNonQuery()
+                    db_address1.ExecuteNonQuery()
+                    db_address2.ExecuteNonQuery()
+                    db_phone.ExecuteNonQuery()
                     db_fax.ExecuteNonQuery()
                     db_con.Close()
 
-                    PrepareCommand(db_command, "UPDATE Sender SET お届け先 = ? WHERE お届け先ID = ?", namebox.Text, Customer.idnum)
-                    PrepareCommand(db_com, "UPDATE Sender SET お届け先フリガナ = ? WHERE お届け先ID = ?", furiganabox.Text, Customer.idnum)
-                    PrepareCommand(db_comm, "UPDATE Sender SET お届け先連名 = ? WHERE お届け先ID = ?", renmeibox.Text, Customer.idnum)
-                    PrepareCommand(db_c, "UPDATE Sender SET お届け先郵便番号 = ? WHERE お届け先ID = ?", postbox1.Text & "-" & postbox2.Text, Customer.idnum)
-                    PrepareCommand(db_co, "UPDATE Sender SET お届け先住所1 = ? WHERE お届け先ID = ?", addressbox1.Text, Customer.idnum)
-                    PrepareCommand(db_comma, "UPDATE Sender SET お届け先住所2 = ? WHERE お届け先ID = ?", addressbox2.Text, Customer.idnum)
-                    PrepareCommand(db_comman, "UPDATE Sender SET お届け先電話番号 = ? WHERE お届け先ID = ?", phonebox1.Text & "-" & phonebox2.Text & "-" & phonebox3.Text, Customer.idnum)
+                    PrepareCommand(db_name, "UPDATE Sender SET お届け先 = ? WHERE お届け先ID = ?", namebox.Text, Customer.idnum)
+                    PrepareCommand(db_furigana, "UPDATE Sender SET お届け先フリガナ = ? WHERE お届け先ID = ?", furiganabox.Text, Customer.idnum)
+                    PrepareCommand(db_renmei, "UPDATE Sender SET お届け先連名 = ? WHERE お届け先ID = ?", renmeibox.Text, Customer.idnum)
+                    PrepareCommand(db_post, "UPDATE Sender SET お届け先郵便番号 = ? WHERE お届け先ID = ?", postbox1.Text & "-" & postbox2.Text, Customer.idnum)
+                    PrepareCommand(db_address1, "UPDATE Sender SET お届け先住所1 = ? WHERE お届け先ID = ?", addressbox1.Text, Customer.idnum)
+                    PrepareCommand(db_address2, "UPDATE Sender SET お届け先住所2 = ? WHERE お届け先ID = ?", addressbox2.Text, Customer.idnum)
+                    PrepareCommand(db_phone, "UPDATE Sender SET お届け先電話番号 = ? WHERE お届け先ID = ?", phonebox1.Text & "-" & phonebox2.Text & "-" & phonebox3.Text, Customer.idnum)
                     If faxbox1.Text = "" Then
                         PrepareCommand(db_fax, "UPDATE Sender SET お届け先Fax番号 ='' WHERE お届け先ID = ?", Customer.idnum)
                     Else
                         PrepareCommand(db_fax, "UPDATE Sender SET お届け先Fax番号 = ? WHERE お届け先ID = ?", faxbox1.Text & "-" & faxbox2.Text & "-" & faxbox3.Text, Customer.idnum)
                     End If
                     db_con.Open()
-                    db_command.ExecuteNonQuery()
-                    db_com.ExecuteNonQuery()
-                    db_comm.ExecuteNonQuery()
-                    db_c.ExecuteNonQuery()
-                    db_co.ExecuteNonQuery()
-                    db_comma.ExecuteNonQuery()
-                    db_comman.ExecuteNonQuery()
+                    db_name.ExecuteNonQuery()
+                    db_furigana.ExecuteNonQuery()
+                    db_renmei.ExecuteNonQuery()
+                    db_post.ExecuteNonQuery()
+                    db_address1.ExecuteNonQuery()
+                    db_address2.ExecuteNonQuery()
+                    db_phone.ExecuteNonQuery()
                     db_fax.ExecuteNonQuery()
                     db_con.Close()
 
                     ' SenderOnly receives only the name, reading and phone number.
-                    PrepareCommand(db_command, "UPDATE SenderOnly SET 送り主 = ? WHERE 送り主ID = ?", namebox.Text, Customer.idnum)
-                    PrepareCommand(db_com, "UPDATE SenderOnly SET 送り主フリガナ = ? WHERE 送り主ID = ?", furiganabox.Text, Customer.idnum)
-                    PrepareCommand(db_comm, "UPDATE SenderOnly SET 送り主電話番号 = ? WHERE 送り主ID = ?", phonebox1.Text & "-" & phonebox2.Text & "-" & phonebox3.Text, Customer.idnum)
+                    PrepareCommand(db_name, "UPDATE SenderOnly SET 送り主 = ? WHERE 送り主ID = ?", namebox.Text, Customer.idnum)
+                    PrepareCommand(db_furigana, "UPDATE SenderOnly SET 送り主フリガナ = ? WHERE 送り主ID = ?", furiganabox.Text, Customer.idnum)
+                    PrepareCommand(db_phone, "UPDATE SenderOnly SET 送り主電話番号 = ? WHERE 送り主ID = ?", phonebox1.Text & "-" & phonebox2.Text & "-" & phonebox3.Text, Customer.idnum)
                     db_con.Open()
-                    db_command.ExecuteNonQuery()
-                    db_com.ExecuteNonQuery()
-                    db_comm.ExecuteNonQuery()
+                    db_name.ExecuteNonQuery()
+                    db_furigana.ExecuteNonQuery()
+                    db_phone.ExecuteNonQuery()
                     Finally
                         db_con.Close()
                     End Try
