@@ -251,13 +251,13 @@ Public Class OrderEdit
             ' This local shadows the form-level destname, so the values captured for
             ' clearbtn_Click are not changed.
             Dim destname As String
-            Dim destnm As String
-            Dim destposs As String
+            Dim destfurigana As String
+            Dim destrenmei As String
             Dim destzipc As String
-            Dim destph As String
-            Dim desta1 As String
-            Dim desta2 As String
-            Dim destph2 As String
+            Dim destaddress1 As String
+            Dim destaddress2 As String
+            Dim destphone As String
+            Dim destfax As String
             Dim destcat As String
             Dim destitem As String
             Dim destitemnum As Integer
@@ -306,17 +306,17 @@ Public Class OrderEdit
             bind_command_addquery09.Parameters.AddWithValue("?", CInt(destbox.SelectedValue.ToString))
 
             con.Open()
-            ' The variable names do not match the columns. Pairing is by query number: for
-            ' example, query06 reads 住所1 into destph, and update 06 writes destph to お届け先住所1.
+            ' Pairing is by query number: for example, query06 reads 住所1 into destaddress1, and
+            ' update 06 writes destaddress1 to お届け先住所1.
             destid = bind_command_addquery01.ExecuteScalar()
             destname = bind_command_addquery02.ExecuteScalar()
-            destnm = bind_command_addquery03.ExecuteScalar()
-            destposs = bind_command_addquery04.ExecuteScalar()
+            destfurigana = bind_command_addquery03.ExecuteScalar()
+            destrenmei = bind_command_addquery04.ExecuteScalar()
             destzipc = bind_command_addquery05.ExecuteScalar()
-            destph = bind_command_addquery06.ExecuteScalar()
-            desta1 = bind_command_addquery07.ExecuteScalar()
-            desta2 = bind_command_addquery08.ExecuteScalar()
-            destph2 = bind_command_addquery09.ExecuteScalar()
+            destaddress1 = bind_command_addquery06.ExecuteScalar()
+            destaddress2 = bind_command_addquery07.ExecuteScalar()
+            destphone = bind_command_addquery08.ExecuteScalar()
+            destfax = bind_command_addquery09.ExecuteScalar()
             con.Close()
 
             destcat = itemcategorybox.Text
@@ -345,11 +345,11 @@ Public Class OrderEdit
             bind_command_addquery02.Parameters.AddWithValue("?", Order.orderid)
             bind_command_addquery03.Parameters.Clear()
             bind_command_addquery03.CommandText = "UPDATE MainOrder SET お届け先フリガナ = ? WHERE 注文ID = ?"
-            bind_command_addquery03.Parameters.AddWithValue("?", If(destnm, ""))
+            bind_command_addquery03.Parameters.AddWithValue("?", If(destfurigana, ""))
             bind_command_addquery03.Parameters.AddWithValue("?", Order.orderid)
             bind_command_addquery04.Parameters.Clear()
             bind_command_addquery04.CommandText = "UPDATE MainOrder SET お届け先連名 = ? WHERE 注文ID = ?"
-            bind_command_addquery04.Parameters.AddWithValue("?", If(destposs, ""))
+            bind_command_addquery04.Parameters.AddWithValue("?", If(destrenmei, ""))
             bind_command_addquery04.Parameters.AddWithValue("?", Order.orderid)
             bind_command_addquery05.Parameters.Clear()
             bind_command_addquery05.CommandText = "UPDATE MainOrder SET お届け先郵便番号 = ? WHERE 注文ID = ?"
@@ -357,19 +357,19 @@ Public Class OrderEdit
             bind_command_addquery05.Parameters.AddWithValue("?", Order.orderid)
             bind_command_addquery06.Parameters.Clear()
             bind_command_addquery06.CommandText = "UPDATE MainOrder SET お届け先住所1 = ? WHERE 注文ID = ?"
-            bind_command_addquery06.Parameters.AddWithValue("?", If(destph, ""))
+            bind_command_addquery06.Parameters.AddWithValue("?", If(destaddress1, ""))
             bind_command_addquery06.Parameters.AddWithValue("?", Order.orderid)
             bind_command_addquery07.Parameters.Clear()
             bind_command_addquery07.CommandText = "UPDATE MainOrder SET お届け先住所2 = ? WHERE 注文ID = ?"
-            bind_command_addquery07.Parameters.AddWithValue("?", If(desta1, ""))
+            bind_command_addquery07.Parameters.AddWithValue("?", If(destaddress2, ""))
             bind_command_addquery07.Parameters.AddWithValue("?", Order.orderid)
             bind_command_addquery08.Parameters.Clear()
             bind_command_addquery08.CommandText = "UPDATE MainOrder SET お届け先電話番号 = ? WHERE 注文ID = ?"
-            bind_command_addquery08.Parameters.AddWithValue("?", If(desta2, ""))
+            bind_command_addquery08.Parameters.AddWithValue("?", If(destphone, ""))
             bind_command_addquery08.Parameters.AddWithValue("?", Order.orderid)
             bind_command_addquery09.Parameters.Clear()
             bind_command_addquery09.CommandText = "UPDATE MainOrder SET お届け先Fax番号 = ? WHERE 注文ID = ?"
-            bind_command_addquery09.Parameters.AddWithValue("?", If(destph2, ""))
+            bind_command_addquery09.Parameters.AddWithValue("?", If(destfax, ""))
             bind_command_addquery09.Parameters.AddWithValue("?", Order.orderid)
 
             ' Commands 10 to 15 are still unused, so they need no Parameters.Clear.
