@@ -137,9 +137,9 @@ Public Class Progress
                     Dim val() As String = orderstr.Split(",")
                     ' In the export order, val(6) and val(15) hold the sender and recipient postal
                     ' codes, and val(9) and val(18) hold their phone numbers.
-                    Dim monfurigana As String = val(6).ToString
-                    Dim montelno As String = val(15).ToString
-                    Dim funfurigana As String = val(9).ToString
+                    Dim monpostno As String = val(6).ToString
+                    Dim funpostno As String = val(15).ToString
+                    Dim montelno As String = val(9).ToString
                     Dim funtelno As String = val(18).ToString
                     ' The two address parts are joined with two spaces into the single TempOrder
                     ' address column.
@@ -148,9 +148,9 @@ Public Class Progress
                     ' Postal codes need at least one hyphen and phone numbers at least two. A
                     ' value with fewer parts throws IndexOutOfRangeException when the parts are
                     ' read below.
-                    Dim monpost() As String = monfurigana.Split("-")
-                    Dim funpost() As String = montelno.Split("-")
-                    Dim montel() As String = funfurigana.Split("-")
+                    Dim monpost() As String = monpostno.Split("-")
+                    Dim funpost() As String = funpostno.Split("-")
+                    Dim montel() As String = montelno.Split("-")
                     Dim funtel() As String = funtelno.Split("-")
                     Dim rr As DataRow = Me.RakuRakuDataSet.Tables("TempOrder").NewRow
                     ' The CSV has no チェック field, so every loaded row starts unchecked.
