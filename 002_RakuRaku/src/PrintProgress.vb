@@ -130,7 +130,7 @@ Public Class PrintProgress
             If YearChoice.yearnum = Year(Today) Then
                 Dim loopvar As Integer
                 Dim strarray_0(), strarray_1() As String
-                Dim postal1, postal2, street1, streetnum1, street2, streetnum2 As String
+                Dim postal1, postal2, phone1, streetnum1, phone2, streetnum2 As String
                 ' Cell indices follow the designer column order. 6 and 15 are the postal codes,
                 ' 7–8 and 16–17 the two address lines, and 9 and 18 the phone numbers. Reordering
                 ' the grid columns changes what each index reads.
@@ -139,8 +139,8 @@ Public Class PrintProgress
                     ' InvalidCastException here.
                     postal1 = MainOrderDataGridView.Rows(loopvar).Cells(6).Value
                     postal2 = MainOrderDataGridView.Rows(loopvar).Cells(15).Value
-                    street1 = MainOrderDataGridView.Rows(loopvar).Cells(9).Value
-                    street2 = MainOrderDataGridView.Rows(loopvar).Cells(18).Value
+                    phone1 = MainOrderDataGridView.Rows(loopvar).Cells(9).Value
+                    phone2 = MainOrderDataGridView.Rows(loopvar).Cells(18).Value
                     ' The two address lines are joined with two spaces, e.g. "A" and "B" give "A
                     ' B".
                     streetnum1 = MainOrderDataGridView.Rows(loopvar).Cells(7).Value & "  " & MainOrderDataGridView.Rows(loopvar).Cells(8).Value
@@ -151,11 +151,11 @@ Public Class PrintProgress
                     strarray_1 = postal2.Split("-"c)
                     Dim drM As DataRow
                     Dim split1, split2 As String()
-                    ' street1 and street2 hold the phone columns, and each needs at least two
+                    ' phone1 and phone2 hold the phone columns, and each needs at least two
                     ' hyphens. For example, "03-1234-5678" gives "03", "1234" and "5678". Any
                     ' parts past the third are dropped.
-                    split1 = street1.Split("-"c)
-                    split2 = street2.Split("-"c)
+                    split1 = phone1.Split("-"c)
+                    split2 = phone2.Split("-"c)
                     ' NewRow only takes the TempOrder schema; the row joins the table at Rows.Add.
                     drM = Me.RakuRakuDataSet.Tables("TempOrder").NewRow()
                     drM("チェック") = False
@@ -208,21 +208,21 @@ Public Class PrintProgress
                         ' fields, indexes 0 to 25, in the same order as the MainOrder grid
                         ' columns. There is no header line: the first line is parsed as an order.
                         OrderArray_0 = orderline.Split(","c) 'データを,ごとの配列に
-                        Dim streeta, streetb, street1, street2, streetnum1, streetnum2 As String
-                        ' streeta and streetb take fields 6 and 15, the postal codes. street1 and
-                        ' street2 take fields 9 and 18, the phone numbers. They are split by the
+                        Dim postal1, postal2, phone1, phone2, streetnum1, streetnum2 As String
+                        ' postal1 and postal2 take fields 6 and 15, the postal codes. phone1 and
+                        ' phone2 take fields 9 and 18, the phone numbers. They are split by the
                         ' same hyphen rules as in the current-year branch.
-                        streeta = OrderArray_0(6).ToString()
-                        streetb = OrderArray_0(15).ToString()
-                        street1 = OrderArray_0(9).ToString()
-                        street2 = OrderArray_0(18).ToString()
+                        postal1 = OrderArray_0(6).ToString()
+                        postal2 = OrderArray_0(15).ToString()
+                        phone1 = OrderArray_0(9).ToString()
+                        phone2 = OrderArray_0(18).ToString()
                         streetnum1 = OrderArray_0(7).ToString() + "  " + OrderArray_0(8).ToString()
                         streetnum2 = OrderArray_0(16).ToString() + "  " + OrderArray_0(17).ToString()
-                        OrderArray_1 = streeta.Split("-"c)
+                        OrderArray_1 = postal1.Split("-"c)
                         Dim OrderArray_2, OrderArray_3, OrderArray_4 As String()
-                        OrderArray_4 = streetb.Split("-"c)
-                        OrderArray_2 = street1.Split("-"c)
-                        OrderArray_3 = street2.Split("-"c)
+                        OrderArray_4 = postal2.Split("-"c)
+                        OrderArray_2 = phone1.Split("-"c)
+                        OrderArray_3 = phone2.Split("-"c)
                         Dim drM As DataRow
                         drM = Me.RakuRakuDataSet.Tables("TempOrder").NewRow()
                         drM("チェック") = False
@@ -328,12 +328,12 @@ Public Class PrintProgress
             If Billing.yearnum = Year(Today) Then
                 Dim loopvar As Integer
                 Dim strarray_0(), strarray_1() As String
-                Dim postal1, postal2, street1, streetnum1, street2, streetnum2 As String
+                Dim postal1, postal2, phone1, streetnum1, phone2, streetnum2 As String
                 For loopvar = 0 To Me.MainOrderDataGridView.Rows.Count - 1
                     postal1 = MainOrderDataGridView.Rows(loopvar).Cells(6).Value
                     postal2 = MainOrderDataGridView.Rows(loopvar).Cells(15).Value
-                    street1 = MainOrderDataGridView.Rows(loopvar).Cells(9).Value
-                    street2 = MainOrderDataGridView.Rows(loopvar).Cells(18).Value
+                    phone1 = MainOrderDataGridView.Rows(loopvar).Cells(9).Value
+                    phone2 = MainOrderDataGridView.Rows(loopvar).Cells(18).Value
                     streetnum1 = MainOrderDataGridView.Rows(loopvar).Cells(7).Value & "  " & MainOrderDataGridView.Rows(loopvar).Cells(8).Value
                     streetnum2 = MainOrderDataGridView.Rows(loopvar).Cells(16).Value & "  " & MainOrderDataGridView.Rows(loopvar).Cells(17).Value
                     strarray_0 = postal1.Split("-"c)
@@ -341,8 +341,8 @@ Public Class PrintProgress
 
                     Dim drM As DataRow
                     Dim split1, split2 As String()
-                    split1 = street1.Split("-"c)
-                    split2 = street2.Split("-"c)
+                    split1 = phone1.Split("-"c)
+                    split2 = phone2.Split("-"c)
                     drM = Me.RakuRakuDataSet.Tables("TempOrder").NewRow()
                     drM("チェック") = False
                     drM("注文ID") = Me.MainOrderDataGridView.Rows(loopvar).Cells(0).Value
@@ -388,18 +388,18 @@ Public Class PrintProgress
                         orderline = sr1.ReadLine() '1行分のデータを取り出す
                         Dim OrderArray_0(), OrderArray_1() As String
                         OrderArray_0 = orderline.Split(","c) 'データを,ごとの配列に
-                        Dim streeta, streetb, street1, street2, streetnum1, streetnum2 As String
-                        streeta = OrderArray_0(6).ToString()
-                        streetb = OrderArray_0(15).ToString()
-                        street1 = OrderArray_0(9).ToString()
-                        street2 = OrderArray_0(18).ToString()
+                        Dim postal1, postal2, phone1, phone2, streetnum1, streetnum2 As String
+                        postal1 = OrderArray_0(6).ToString()
+                        postal2 = OrderArray_0(15).ToString()
+                        phone1 = OrderArray_0(9).ToString()
+                        phone2 = OrderArray_0(18).ToString()
                         streetnum1 = OrderArray_0(7).ToString() + "  " + OrderArray_0(8).ToString()
                         streetnum2 = OrderArray_0(16).ToString() + "  " + OrderArray_0(17).ToString()
-                        OrderArray_1 = streeta.Split("-"c)
+                        OrderArray_1 = postal1.Split("-"c)
                         Dim OrderArray_2, OrderArray_3, OrderArray_4 As String()
-                        OrderArray_4 = streetb.Split("-"c)
-                        OrderArray_2 = street1.Split("-"c)
-                        OrderArray_3 = street2.Split("-"c)
+                        OrderArray_4 = postal2.Split("-"c)
+                        OrderArray_2 = phone1.Split("-"c)
+                        OrderArray_3 = phone2.Split("-"c)
                         Dim drM As DataRow
                         drM = Me.RakuRakuDataSet.Tables("TempOrder").NewRow()
                         drM("チェック") = False
@@ -450,12 +450,12 @@ Public Class PrintProgress
             If Slip.yearnum = Year(Today) Then
                 Dim loopvar As Integer
                 Dim strarray_0(), strarray_1() As String
-                Dim postal1, postal2, street1, streetnum1, street2, streetnum2 As String
+                Dim postal1, postal2, phone1, streetnum1, phone2, streetnum2 As String
                 For loopvar = 0 To Me.MainOrderDataGridView.Rows.Count - 1
                     postal1 = MainOrderDataGridView.Rows(loopvar).Cells(6).Value
                     postal2 = MainOrderDataGridView.Rows(loopvar).Cells(15).Value
-                    street1 = MainOrderDataGridView.Rows(loopvar).Cells(9).Value
-                    street2 = MainOrderDataGridView.Rows(loopvar).Cells(18).Value
+                    phone1 = MainOrderDataGridView.Rows(loopvar).Cells(9).Value
+                    phone2 = MainOrderDataGridView.Rows(loopvar).Cells(18).Value
                     streetnum1 = MainOrderDataGridView.Rows(loopvar).Cells(7).Value & "  " & MainOrderDataGridView.Rows(loopvar).Cells(8).Value
                     streetnum2 = MainOrderDataGridView.Rows(loopvar).Cells(16).Value & "  " & MainOrderDataGridView.Rows(loopvar).Cells(17).Value
                     strarray_0 = postal1.Split("-"c)
@@ -463,8 +463,8 @@ Public Class PrintProgress
 
                     Dim drM As DataRow
                     Dim split1, split2 As String()
-                    split1 = street1.Split("-"c)
-                    split2 = street2.Split("-"c)
+                    split1 = phone1.Split("-"c)
+                    split2 = phone2.Split("-"c)
                     drM = Me.RakuRakuDataSet.Tables("TempOrder").NewRow()
                     drM("チェック") = False
                     drM("注文ID") = Me.MainOrderDataGridView.Rows(loopvar).Cells(0).Value
@@ -510,18 +510,18 @@ Public Class PrintProgress
                         orderline = sr1.ReadLine() '1行分のデータを取り出す
                         Dim OrderArray_0(), OrderArray_1() As String
                         OrderArray_0 = orderline.Split(","c) 'データを,ごとの配列に
-                        Dim streeta, streetb, street1, street2, streetnum1, streetnum2 As String
-                        streeta = OrderArray_0(6).ToString()
-                        streetb = OrderArray_0(15).ToString()
-                        street1 = OrderArray_0(9).ToString()
-                        street2 = OrderArray_0(18).ToString()
+                        Dim postal1, postal2, phone1, phone2, streetnum1, streetnum2 As String
+                        postal1 = OrderArray_0(6).ToString()
+                        postal2 = OrderArray_0(15).ToString()
+                        phone1 = OrderArray_0(9).ToString()
+                        phone2 = OrderArray_0(18).ToString()
                         streetnum1 = OrderArray_0(7).ToString() + "  " + OrderArray_0(8).ToString()
                         streetnum2 = OrderArray_0(16).ToString() + "  " + OrderArray_0(17).ToString()
-                        OrderArray_1 = streeta.Split("-"c)
+                        OrderArray_1 = postal1.Split("-"c)
                         Dim OrderArray_2, OrderArray_3, OrderArray_4 As String()
-                        OrderArray_4 = streetb.Split("-"c)
-                        OrderArray_2 = street1.Split("-"c)
-                        OrderArray_3 = street2.Split("-"c)
+                        OrderArray_4 = postal2.Split("-"c)
+                        OrderArray_2 = phone1.Split("-"c)
+                        OrderArray_3 = phone2.Split("-"c)
                         Dim drM As DataRow
                         drM = Me.RakuRakuDataSet.Tables("TempOrder").NewRow()
                         drM("チェック") = False
