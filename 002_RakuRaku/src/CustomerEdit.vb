@@ -145,7 +145,6 @@ Public Class CustomerEdit
 
             Dim dclass() As String
             Dim shokki As String
-            Dim h As String
             Dim yuubin As String
             ' KEN_ALL.CSV is read as Shift-JIS. The reader is opened before validation and is
             ' closed on each branch below.
@@ -177,8 +176,6 @@ Public Class CustomerEdit
 
                 shokki = str.Remove(3, 1)
 
-                h = shokki
-
                 Do Until IsNothing(s)
 
                     dclass = s.Split(",")
@@ -186,7 +183,7 @@ Public Class CustomerEdit
                     yuubin = dclass(2)
                     yuubin = yuubin.Replace("""", "")
 
-                    If h = yuubin Then
+                    If shokki = yuubin Then
                         Dim hon As String
                         ' Columns 6, 7 and 8 are joined into one address with their quotes
                         ' stripped. Only the first matching line is used, and addressbox1 is left
@@ -240,7 +237,6 @@ Public Class CustomerEdit
 
                     Dim dclass() As String
                     Dim shokki As String
-                    Dim h As String
                     Dim yuubin As String
                     Dim s As String
                     s = r.ReadLine()
@@ -250,7 +246,6 @@ Public Class CustomerEdit
 
                     shokki = str.Remove(3, 1)
 
-                    h = shokki
                     Do Until IsNothing(s)
 
                         dclass = s.Split(",")
@@ -258,7 +253,7 @@ Public Class CustomerEdit
                         yuubin = dclass(2)
                         yuubin = yuubin.Replace("""", "")
 
-                        If h = yuubin Then
+                        If shokki = yuubin Then
                             Dim hon As String
                             hon = dclass(6) & dclass(7) & dclass(8)
                             hon = hon.Replace("""", "")
