@@ -61,14 +61,14 @@ Public Class ItemCategoryEdit
 
     Private Sub categorynamebox_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles categorynamebox.Leave
 
-        Dim uwgu_target(0) As Char
-        uwgu_target(0) = ","c
+        Dim find(0) As Char
+        find(0) = ","c
 
-        Dim DB_nyanyan As Integer
+        Dim ret As Integer
 
-        DB_nyanyan = categorynamebox.Text.IndexOfAny(uwgu_target, 0)
+        ret = categorynamebox.Text.IndexOfAny(find, 0)
 
-        If DB_nyanyan > -1 Then
+        If ret > -1 Then
             MessageBox.Show("『,』カンマは使用出来ません。")
             ' Clearing the box makes a later submit fail the empty-name check.
             categorynamebox.Text = Nothing
