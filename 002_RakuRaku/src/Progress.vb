@@ -12,28 +12,25 @@ Public Class Progress
         ' A yearcheck of 1 selects the year-end split; any other value loads a saved year back for
         ' charting.
         If Main.yearcheck = 1 Then
-            Dim likerow As Integer = 0
-            Dim likecon As New OleDb.OleDbConnection
-            likecon.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\RakuRaku農業生活\RakuRaku.mdb"
+            Dim rowcount As Integer = 0
+            Dim countcon As New OleDb.OleDbConnection
+            countcon.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\RakuRaku農業生活\RakuRaku.mdb"
             Dim co As New OleDb.OleDbCommand
-            Dim cy As New OleDb.OleDbCommand
-            co.Connection = likecon
-            cy.Connection = likecon
+            co.Connection = countcon
             co.CommandText = "SELECT COUNT(*) FROM MainOrder"
-            cy.CommandText = "SELECT カテゴリ名 FROM ItemCategory ORDER BY カテゴリ名"
-            likecon.Open()
-            likerow = co.ExecuteScalar
-            likecon.Close()
-            probar.Maximum = likerow
+            countcon.Open()
+            rowcount = co.ExecuteScalar
+            countcon.Close()
+            probar.Maximum = rowcount
             probar.Minimum = 0
             co.CommandText = "SELECT COUNT(*) FROM Expense"
-            likecon.Open()
-            likerow = co.ExecuteScalar
-            likecon.Close()
+            countcon.Open()
+            rowcount = co.ExecuteScalar
+            countcon.Close()
             ' Each order and expense row advances the bar twice, once when written to CSV and once
             ' when deleted. With 30 orders and 10 expenses the maximum is 80, and writing and
             ' deleting add 40 each.
-            probar.Maximum = (probar.Maximum + likerow) * 2
+            probar.Maximum = (probar.Maximum + rowcount) * 2
         Else
             ' Loading adds one step per CSV line from both files, so itemnum must cover their
             ' total line count. Otherwise setting Value past Maximum throws.
