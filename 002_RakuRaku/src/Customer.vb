@@ -94,13 +94,13 @@ Public Class Customer
             Return
         End If
 
-        Dim MySqlCon As New OleDbConnection
-        MySqlCon.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\RakuRaku農業生活\RakuRaku.mdb"
-        Dim cmd As OleDbCommand = MySqlCon.CreateCommand()
+        Dim accessCn As New OleDbConnection
+        accessCn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\RakuRaku農業生活\RakuRaku.mdb"
+        Dim cmd As OleDbCommand = accessCn.CreateCommand()
         cmd.CommandText = "SELECT COUNT(*) FROM Customer"
-        MySqlCon.Open()
+        accessCn.Open()
         Dim count As Integer = CInt(cmd.ExecuteScalar())
-        MySqlCon.Close()
+        accessCn.Close()
         'お試し版は３人まで
         If count >= 3 Then
             MessageBox.Show("『お試し版』の顧客登録は３人までです。" & vbCrLf & "機能をすべて使用するには『製品版』を購入する必要があります。")
@@ -112,9 +112,9 @@ Public Class Customer
             addressbox1.Text, addressbox2.Text, phonebox1.Text & "-" & phonebox2.Text & "-" & phonebox3.Text, fax}
             cmd.Parameters.AddWithValue("?", value)
         Next
-        MySqlCon.Open()
+        accessCn.Open()
         Dim cnt As Integer = cmd.ExecuteNonQuery()
-        MySqlCon.Close()
+        accessCn.Close()
         MessageBox.Show(cnt & "件の顧客を追加しました")
 
         For Each box As TextBox In {namebox, furiganabox, renmeibox, postbox1, postbox2, addressbox1, addressbox2, phonebox1, phonebox2, phonebox3, faxbox1, faxbox2, faxbox3}
@@ -149,10 +149,10 @@ Public Class Customer
         Dim deletename As String = CStr(Me.CustomerDataGridView.CurrentRow.Cells(1).Value)
         If MessageBox.Show(deletename & " を削除します。", "確認", MessageBoxButtons.YesNo) <> Windows.Forms.DialogResult.Yes Then Return
 
-        Dim MySqlCon As New OleDbConnection
-        MySqlCon.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\RakuRaku農業生活\RakuRaku.mdb"
-        Dim cmd As OleDbCommand = MySqlCon.CreateCommand()
-        MySqlCon.Open()
+        Dim accessCn As New OleDbConnection
+        accessCn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\RakuRaku農業生活\RakuRaku.mdb"
+        Dim cmd As OleDbCommand = accessCn.CreateCommand()
+        accessCn.Open()
         cmd.CommandText = "DELETE FROM Customer WHERE ID = ?"
         cmd.Parameters.AddWithValue("?", idnum)
         cmd.ExecuteNonQuery()
@@ -165,7 +165,7 @@ Public Class Customer
         cmd.CommandText = "DELETE FROM SenderOnly WHERE 送り主ID NOT IN (SELECT 送り主ID FROM Sender)"
         cmd.Parameters.Clear()
         cmd.ExecuteNonQuery()
-        MySqlCon.Close()
+        accessCn.Close()
         MessageBox.Show(deletename & "のデータを削除しました")
         Me.CustomerTableAdapter.sortbyfurigana(Me.RakuRakuDataSet.Customer)
     End Sub

@@ -9,8 +9,8 @@ Public Class Item
     ''' <param name="e">商品管理フォーム起動状態</param>
     Private Sub Item_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.ItemTableAdapter.Fill(Me.RakuRakuDataSet.Item)
-        Dim MySqlCon As OleDbConnection
-        Dim MysqlCmd As OleDbCommand
+        Dim accessCn As OleDbConnection
+        Dim accessCm As OleDbCommand
         Dim DataReader As Data.OleDb.OleDbDataReader
         Dim i As Integer
 
@@ -30,17 +30,17 @@ Public Class Item
         salesperiod2.DropDownStyle = ComboBoxStyle.DropDownList
         salesperiod3.DropDownStyle = ComboBoxStyle.DropDownList
 
-        MySqlCon = New OleDbConnection()
-        MySqlCon.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\RakuRaku農業生活\RakuRaku.mdb"
+        accessCn = New OleDbConnection()
+        accessCn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\RakuRaku農業生活\RakuRaku.mdb"
 
         'アクセスコマンド
-        MysqlCmd = New OleDbCommand()
-        MysqlCmd.Connection = MySqlCon
-        MysqlCmd.CommandText = "SELECT * FROM ItemCategory"
+        accessCm = New OleDbCommand()
+        accessCm.Connection = accessCn
+        accessCm.CommandText = "SELECT * FROM ItemCategory"
 
         'データベースオープン
-        MySqlCon.Open()
-        DataReader = MysqlCmd.ExecuteReader()
+        accessCn.Open()
+        DataReader = accessCm.ExecuteReader()
         'ItemCategoryテーブルをコンボボックスに表示
         categorydisplaybox.Items.Add("すべて表示")
 
@@ -52,7 +52,7 @@ Public Class Item
                 categorydisplaybox.Items.Add(DataReader(i))
             Next
         Loop
-        MySqlCon.Close()
+        accessCn.Close()
     End Sub
 
     ''' <summary>一年中入力時、販売時期をコンボボックスに入力不可能にするイベントの発生</summary>
@@ -183,17 +183,17 @@ Public Class Item
             ' "4月の中旬頃から3週間". 一年中 is stored alone.
             salesPeriod = salesperiod1.Text + "の" + salesperiod2.Text + "頃から" + salesperiod3.Text
         End If
-        Dim MySqlCon As OleDbConnection
+        Dim accessCn As OleDbConnection
         Dim cmd As OleDbCommand
         Dim countCmd As OleDbCommand
         Dim count As Integer
-        MySqlCon = New OleDbConnection()
-        MySqlCon.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\RakuRaku農業生活\RakuRaku.mdb"
-        cmd = MySqlCon.CreateCommand()
+        accessCn = New OleDbConnection()
+        accessCn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\RakuRaku農業生活\RakuRaku.mdb"
+        cmd = accessCn.CreateCommand()
 
         '既存の商品かを確認、行数を「count」に代入
         countCmd = New OleDbCommand
-        countCmd.Connection = MySqlCon
+        countCmd.Connection = accessCn
         countCmd.CommandText = "SELECT COUNT(*) FROM Item WHERE 商品名 = ? AND カテゴリ = ? AND 価格 = ? AND 販売時期 = ?"
         ' OleDb parameters are matched by position, not name. These four calls must stay in the
         ' order of the ? marks.
@@ -203,11 +203,11 @@ Public Class Item
         ' empty check above stops before this point, so CInt gets a whole number here.
         countCmd.Parameters.AddWithValue("?", CInt(pricebox.Text))
         countCmd.Parameters.AddWithValue("?", salesPeriod)
-        MySqlCon.Open()
+        accessCn.Open()
         ' A duplicate means all four fields match. The same name with a different price or season
         ' is inserted as a new row.
         count = CInt(countCmd.ExecuteScalar())
-        MySqlCon.Close()
+        accessCn.Close()
         '既存の商品がある場合に警告
         check = count > 0
         If check Then
@@ -222,11 +222,11 @@ Public Class Item
         cmd.Parameters.AddWithValue("?", categorybox.Text)
         cmd.Parameters.AddWithValue("?", CInt(pricebox.Text))
         cmd.Parameters.AddWithValue("?", salesPeriod)
-        MySqlCon.Open()
+        accessCn.Open()
         ' ExecuteNonQuery returns the number of inserted rows, shown in the message below.
         Dim cnt As Integer = cmd.ExecuteNonQuery()
         MessageBox.Show(cnt & "件の商品を追加しました")
-        MySqlCon.Close()
+        accessCn.Close()
 
         '登録ボタンを押されたらフォームを操作する部分を消す
         itembox.Text = Nothing
@@ -268,16 +268,16 @@ Public Class Item
         check = result = Windows.Forms.DialogResult.Yes
 
         If check Then
-            Dim MySqlCon As OleDbConnection
+            Dim accessCn As OleDbConnection
             Dim cmd As OleDbCommand
-            MySqlCon = New OleDbConnection()
-            MySqlCon.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\RakuRaku農業生活\RakuRaku.mdb"
-            cmd = MySqlCon.CreateCommand()
+            accessCn = New OleDbConnection()
+            accessCn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\RakuRaku農業生活\RakuRaku.mdb"
+            cmd = accessCn.CreateCommand()
 
             cmd.CommandText = "DELETE FROM Item WHERE 商品ID = " & cell1
-            MySqlCon.Open()
+            accessCn.Open()
             cmd.ExecuteNonQuery()
-            MySqlCon.Close()
+            accessCn.Close()
             MessageBox.Show(deletename & "のデータを削除しました")
 
             Try
@@ -355,21 +355,21 @@ Public Class Item
         ' existing ones are not doubled.
         categorydisplaybox.Items.Clear()
 
-        Dim MySqlCon As OleDbConnection
-        Dim MysqlCmd As OleDbCommand
+        Dim accessCn As OleDbConnection
+        Dim accessCm As OleDbCommand
         Dim DataReader As Data.OleDb.OleDbDataReader
         Dim i As Integer
-        MySqlCon = New OleDbConnection()
-        MySqlCon.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\RakuRaku農業生活\RakuRaku.mdb"
+        accessCn = New OleDbConnection()
+        accessCn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\RakuRaku農業生活\RakuRaku.mdb"
 
         'アクセスコマンド
-        MysqlCmd = New OleDbCommand()
-        MysqlCmd.Connection = MySqlCon
-        MysqlCmd.CommandText = "SELECT * FROM ItemCategory"
+        accessCm = New OleDbCommand()
+        accessCm.Connection = accessCn
+        accessCm.CommandText = "SELECT * FROM ItemCategory"
 
         'データベースオープン
-        MySqlCon.Open()
-        DataReader = MysqlCmd.ExecuteReader()
+        accessCn.Open()
+        DataReader = accessCm.ExecuteReader()
         'ItemCategoryテーブルをコンボボックスに表示
         categorydisplaybox.Items.Add("すべて表示")
 
@@ -380,6 +380,6 @@ Public Class Item
                 categorydisplaybox.Items.Add(DataReader(i))
             Next
         Loop
-        MySqlCon.Close()
+        accessCn.Close()
     End Sub
 End Class
