@@ -1,6 +1,7 @@
 ' Stand-in for the Jet OLE DB provider (System.Data.OleDb), which Mono lacks: OleDbConnection,
-' OleDbTransaction and OleDbDataAdapter, with the members that the program and its table adapters call. The work goes to
-' SQLite through Mono.Data.Sqlite; the connection string's Data Source names the SQLite file as given.
+' OleDbTransaction and OleDbDataAdapter, with the members that the program and its table adapters
+' call. The work goes to SQLite through Mono.Data.Sqlite; the connection string's Data Source names
+' the SQLite file as given.
 Imports System.Data.Common
 Imports Mono.Data.Sqlite
 
