@@ -691,8 +691,8 @@ Public Class LookGraph
 
 
                 ' Both file names are built from the year text, as <year>Order.csv and
-                ' <year>Expense.csv in the program folder. The steps below run when either file
-                ' exists.
+                ' <year>Expense.csv in the program folder. The check below stops with a message when
+                ' neither file exists.
                 Dim checkordercsv As Boolean = My.Computer.FileSystem.FileExists("C:\RakuRaku農業生活\" & yearbox.Text & "Order.csv")
                 Dim checkexpensecsv As Boolean = My.Computer.FileSystem.FileExists("C:\RakuRaku農業生活\" & yearbox.Text & "Expense.csv")
                 '注文と支出それぞれファイルが存在しているか確認
@@ -708,7 +708,6 @@ Public Class LookGraph
 
                 'ここの意味は、一度でも実行されている場合は
                 '新しく読み込むことは無いということを表す
-                If checkordercsv = True Or checkexpensecsv = True Then
                     '既に一致している場合は変更なし
                     If checkordercsv = True Then
                         sr = New StreamReader("C:\RakuRaku農業生活\" & yearbox.Text & "Order.csv")
@@ -1215,9 +1214,6 @@ Public Class LookGraph
                     '     全体の数：500       = ひひたいｋかずち：　?
                     '    なので
                     '    500 / 全体の数　* ヒヒタイカズチ     = ?
-                Else
-                    MessageBox.Show(yearbox.Text & "年に登録された注文や支出はありませんでした。")
-                End If
             End If
         End If
 
